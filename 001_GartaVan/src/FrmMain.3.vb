@@ -150,6 +150,7 @@ Partial Public Class FrmMain
                 ShowTouchPrompt("ElroNixSQL Server Connection was Established but a Login Error Has Occured" & System.Environment.NewLine & System.Environment.NewLine & "Technical Description: " & ex.Message, "System Login Failure", True, "OK", "", False, 0, True)
                 Me.Show()
             End Try
+            InspectActivation()
         Catch ex2 As MySqlException
             Me.Cursor = Cursors.Default
             ShowTouchPrompt("Unable To Establish Connection to Database" & System.Environment.NewLine & System.Environment.NewLine & "Technical Description: " & ex2.Message, "ElroNix", True, "OK", "", False, 0, True)

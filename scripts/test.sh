@@ -1,0 +1,24 @@
+#!/bin/bash
+# Installs what is missing, builds, starts the servers the start command uses, loads a fresh test
+# database (gartavan_test) into them, and runs the NUnit tests under Mono.
+source "$(dirname "$0")/env.sh"
+install_missing
+build GartaVan.sln
+start_db 3306 'YOUR_DB_PASSWORD'
+load_schema 3306 'YOUR_DB_PASSWORD' gartavan
+load_schema 3306 'YOUR_DB_PASSWORD' gartavan_test fresh
+source "$ROOT/stubs/storedb.sh"
+load_schema 3307 '<password>' gartavan_test fresh
+start_display
+export XDG_DATA_HOME="$RUN/testhome"
+RUNNER=$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
+cd "$RUN"
+set +e
+mono "$RUNNER" "$ROOT/tests/bin/Debug/net48/GartaVanTests.dll" --labels=After --result="$RUN/TestResult.xml" "$@" | tee "$RUN/test.log" | grep -vE "^\s*$" | tail -n 60
+set -e
+python3 - "$RUN/TestResult.xml" <<'PY'
+import sys, xml.etree.ElementTree as ET
+r = ET.parse(sys.argv[1]).getroot()
+print(f"{r.get('passed')} passed, {r.get('failed')} failed")
+sys.exit(1 if int(r.get('failed')) or not int(r.get('passed')) else 0)
+PY

@@ -1,0 +1,65 @@
+Imports MySql.Data.MySqlClient
+
+<Assembly: Apartment(Threading.ApartmentState.STA)>
+
+''' <summary>
+''' The test database (gartavan_test on the start command's server, loaded fresh by
+''' scripts/test.sh) and the store's one on 3307.
+''' </summary>
+Public Module TestDb
+    Public Const ConnString As String = "Server=127.0.0.1;Port=3306;Uid=root;Pwd=YOUR_DB_PASSWORD;Database=gartavan_test;Convert Zero Datetime=True"
+    Public Const StoreConnString As String = "Server=127.0.0.1;Port=3307;Uid=root;Pwd=<password>;Database=gartavan_test;Convert Zero Datetime=True"
+
+    ''' <summary>Points the program's settings and globals at the test database.</summary>
+    Public Sub UseTestDatabase(Optional port As String = "3306")
+        Dim s = GartaVan.My.MySettings.Default
+        s.HostIP = "127.0.0.1" : s.Port = port : s.Dbase = "gartavan_test"
+        GartaVan.ModGlobals.myConnString = ConnString
+        GartaVan.ModGlobals.InitializeDataAccess(ConnString)
+    End Sub
+
+    Public Function Exec(sql As String, Optional conn As String = ConnString) As Object
+        Using c As New MySqlConnection(conn)
+            c.Open()
+            Return New MySqlCommand(sql, c).ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Lets shown forms run their pending events.</summary>
+    Public Sub Pump(Optional times As Integer = 20)
+        For i = 1 To times
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+End Module
+
+''' <summary>
+''' Answers modal dialogs while a test runs: each modal form seen is handed to the action (by
+''' default its prompt text is kept and it is closed).
+''' </summary>
+Public Class DialogAnswerer
+    Implements IDisposable
+    Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly answer As Action(Of Form)
+    Private WithEvents timer As New Timer With {.Interval = 50}
+
+    Public Sub New(Optional answer As Action(Of Form) = Nothing)
+        Me.answer = If(answer, Sub(f) f.Close())
+        timer.Start()
+    End Sub
+
+    Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.Modal AndAlso f.Visible AndAlso Not f.IsDisposed Then
+                Dim p = TryCast(f, FrmTouchPrompts)
+                Seen.Add(If(p IsNot Nothing, p.Lbl.Text, f.Name))
+                answer(f)
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Stop()
+    End Sub
+End Class
