@@ -7,19 +7,20 @@ Imports MySql.Data.MySqlClient
 ''' scripts/test.sh) and the store's one on 3307.
 ''' </summary>
 Public Module TestDb
-    Public Const ConnString As String = "Server=127.0.0.1;Port=3306;Uid=root;Pwd=YOUR_DB_PASSWORD;Database=gartavan_test;Convert Zero Datetime=True"
-    Public Const StoreConnString As String = "Server=127.0.0.1;Port=3307;Uid=root;Pwd=<password>;Database=gartavan_test;Convert Zero Datetime=True"
+    Public ReadOnly DbName As String = If(Environment.GetEnvironmentVariable("GARTAVAN_TEST_DB"), "gartavan_test")
+    Public ReadOnly ConnString As String = "Server=127.0.0.1;Port=3306;Uid=root;Pwd=YOUR_DB_PASSWORD;Database=" & DbName & ";Convert Zero Datetime=True"
+    Public ReadOnly StoreConnString As String = "Server=127.0.0.1;Port=3307;Uid=root;Pwd=<password>;Database=" & DbName & ";Convert Zero Datetime=True"
 
     ''' <summary>Points the program's settings and globals at the test database.</summary>
     Public Sub UseTestDatabase(Optional port As String = "3306")
         Dim s = GartaVan.My.MySettings.Default
-        s.HostIP = "127.0.0.1" : s.Port = port : s.Dbase = "gartavan_test"
+        s.HostIP = "127.0.0.1" : s.Port = port : s.Dbase = DbName
         GartaVan.ModGlobals.myConnString = ConnString
         GartaVan.ModGlobals.InitializeDataAccess(ConnString)
     End Sub
 
-    Public Function Exec(sql As String, Optional conn As String = ConnString) As Object
-        Using c As New MySqlConnection(conn)
+    Public Function Exec(sql As String, Optional conn As String = Nothing) As Object
+        Using c As New MySqlConnection(If(conn, ConnString))
             c.Open()
             Return New MySqlCommand(sql, c).ExecuteScalar()
         End Using
