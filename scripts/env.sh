@@ -59,6 +59,15 @@ load_schema() {
   fi
 }
 
+# start_smtp: the mail stand-in, Python's SMTP debugging server on localhost:2525; each message it
+# receives is printed to run/smtp.log.
+export GARTAVAN_SMTP_LOG="$RUN/smtp.log"
+start_smtp() {
+  (exec 3<>/dev/tcp/127.0.0.1/2525) 2>/dev/null && return
+  /usr/bin/python3 -u -W ignore -m smtpd -n -c DebuggingServer localhost:2525 >>"$GARTAVAN_SMTP_LOG" 2>&1 &
+  sleep 1
+}
+
 start_display() {
   if [ -z "$DISPLAY" ]; then
     export DISPLAY=:99

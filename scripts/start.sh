@@ -8,6 +8,7 @@ start_db 3306 'YOUR_DB_PASSWORD'
 load_schema 3306 'YOUR_DB_PASSWORD' gartavan
 source "$ROOT/stubs/storedb.sh"
 load_schema 3307 '<password>' gartavan
+start_smtp
 start_display
 cd "$ROOT/001_GartaVan/src/bin/Debug/net48"
 exec mono GartaVan.exe

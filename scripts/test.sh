@@ -10,6 +10,7 @@ load_schema 3306 'YOUR_DB_PASSWORD' gartavan
 load_schema 3306 'YOUR_DB_PASSWORD' "$GARTAVAN_TEST_DB" fresh
 source "$ROOT/stubs/storedb.sh"
 load_schema 3307 '<password>' "$GARTAVAN_TEST_DB" fresh
+start_smtp
 start_display
 export XDG_DATA_HOME="$RUN/home-$GARTAVAN_TEST_DB"
 RUNNER=$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)

@@ -1,4 +1,4 @@
-''' <summary>J1 start and login, J2 activation banner, J15 settings.</summary>
+''' <summary>J1 start and login, J2 activation banner, J15 settings, J16 exit.</summary>
 <TestFixture>
 Public Class MainTests
     <SetUp>
@@ -11,8 +11,9 @@ Public Class MainTests
         Using answers As New DialogAnswerer, f As New FrmMain
             f.Show() : Pump()
             Assert.That(f.MdiChildren.Select(Function(c) c.Name), Has.Member("FrmAnalyticsSnapIn"))
-            Assert.That(f.RegMessage.Caption, [Is].EqualTo("PRODUCT ACTIVATION REQUIRED"))
-            Assert.That(f.RegMessage.Visibility, [Is].EqualTo(DevExpress.XtraBars.BarItemVisibility.Always))
+            Dim banner = AllControls(f).OfType(Of DevExpress.XtraBars.Ribbon.RibbonStatusBar).Single().Controls(0).Controls.OfType(Of Label).Single(Function(l) l.Visible AndAlso l.Text <> "")
+            Assert.That(banner.Text, [Is].EqualTo("PRODUCT ACTIVATION REQUIRED"))
+            Assert.That(banner.ForeColor, [Is].EqualTo(Color.DarkRed))
             Assert.That(answers.Seen, Has.None.Contains("Connection to Database"))
         End Using
     End Sub
@@ -28,14 +29,18 @@ Public Class MainTests
     End Sub
 
     <Test>
-    Public Sub SettingsFormSavesWhatFrmMainReads()
-        Using f As New FrmSettings
+    Public Sub SettingsSavedFromTheRibbonAreReadBackAndExitCloses()
+        Using answers As New DialogAnswerer, f As New FrmMain
             f.Show() : Pump()
-            Assert.That(f.txtPort.Text, [Is].EqualTo("3306"))
-            f.txtPort.Text = "3310"
-            f.tspSaveClose.PerformClick()
+            ClickRibbon(f, "Settings")
+            Dim s = f.MdiChildren.OfType(Of FrmSettings).Single()
+            Assert.That(s.txtPort.Text, [Is].EqualTo("3306"))
+            s.txtPort.Text = "3310"
+            s.tspSaveClose.PerformClick()
+            GartaVan.My.MySettings.Default.Reload()
+            Assert.That(GartaVan.My.MySettings.Default.Port, [Is].EqualTo("3310"))
+            ClickRibbon(f, "Exit ElroNix")
+            Assert.That(f.Visible, [Is].False)
         End Using
-        GartaVan.My.MySettings.Default.Reload()
-        Assert.That(GartaVan.My.MySettings.Default.Port, [Is].EqualTo("3310"))
     End Sub
 End Class

@@ -26,6 +26,23 @@ Public Module TestDb
         End Using
     End Function
 
+    ''' <summary>Clicks the ribbon button with this caption as a person would: its tab first.</summary>
+    Public Sub ClickRibbon(f As Form, caption As String)
+        Dim b = AllControls(f).OfType(Of Button).First(Function(c) c.Text = caption)
+        Dim tab = b.Parent
+        Do Until TypeOf tab Is TabPage
+            tab = tab.Parent
+        Loop
+        DirectCast(tab.Parent, TabControl).SelectedTab = DirectCast(tab, TabPage)
+        Pump(2)
+        b.PerformClick()
+        Pump()
+    End Sub
+
+    Public Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
     ''' <summary>Lets shown forms run their pending events.</summary>
     Public Sub Pump(Optional times As Integer = 20)
         For i = 1 To times

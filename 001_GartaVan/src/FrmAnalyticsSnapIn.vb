@@ -186,7 +186,7 @@ Public Class FrmAnalyticsSnapIn
                     End If
                 End If
 
-                Dim ds9 As DataSet = Launch.GetBusyCityMo
+                Dim ds9 As DataSet = Launch.GetBusySectorMo
                 If ds9.Tables(0).Rows.Count = 0 Then
                     tiBusySector.Text = "Busiest Sector Within Busiest City This Month" & vbCrLf & vbCrLf & "No Sectors Recorded"
                 Else

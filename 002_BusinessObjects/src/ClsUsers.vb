@@ -933,6 +933,7 @@ Public Class ClsUsers
             cmd.Parameters.Add("iUsr", MySql.Data.MySqlClient.MySqlDbType.VarChar, 15).Value = user
 
             'Execute Command
+            ds.Clear()
             da.SelectCommand = cmd
             da.Fill(ds)
 
@@ -1021,6 +1022,7 @@ Public Class ClsUsers
             cmd.Parameters.Add("id", MySql.Data.MySqlClient.MySqlDbType.Int24).Value = id
 
             'Execute Command
+            ds.Clear()
             da.SelectCommand = cmd
             da.Fill(ds)
 
@@ -1090,6 +1092,7 @@ Public Class ClsUsers
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "usp_DeleteUserDepts"
             cmd.Connection = conn
+            cmd.Parameters.Clear()
             cmd.Parameters.Add("id", MySql.Data.MySqlClient.MySqlDbType.Int24).Value = id
             cmd.ExecuteScalar()
             conn.Close()
@@ -1129,6 +1132,7 @@ Public Class ClsUsers
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "usp_DeleteUserAndUserDepts"
             cmd.Connection = conn
+            cmd.Parameters.Clear()
             cmd.Parameters.Add("iUser", MySql.Data.MySqlClient.MySqlDbType.VarChar, 15).Value = user
             cmd.Parameters.Add("id", MySql.Data.MySqlClient.MySqlDbType.Int24).Value = id
             cmd.ExecuteScalar()
@@ -1152,6 +1156,7 @@ Public Class ClsUsers
             cmd.CommandText = "usp_SelectUsersBelongingToDepartment"
             cmd.Parameters.Clear()
             cmd.Parameters.Add("name", MySql.Data.MySqlClient.MySqlDbType.VarChar, 20).Value = str
+            ds.Clear()
             da.SelectCommand = cmd
             da.Fill(ds)
 

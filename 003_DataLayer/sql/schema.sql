@@ -55,6 +55,10 @@ CREATE TABLE tblnotes (
   Tag VARCHAR(30), Type VARCHAR(2), RefID INT, Notes LONGTEXT, DteR DATETIME
 );
 
+-- the dataset version shown on the analytics window (issue 3)
+CREATE TABLE tblversion (Rel VARCHAR(20) NOT NULL);
+INSERT INTO tblversion (Rel) VALUES ('1.0.0');
+
 -- ---------------------------------------------------------------- company record
 INSERT INTO tblcr (NameEdit, City, Module, StoreID, OS, LastOCheck, Eml, SmtpServer, SmtpAuth, SmtpPort, SmtpUser, SmtpPass, SmtpReply, Audio)
 VALUES ('GartaVan Deliveries', 'Toronto', 'Delivery', '001', '', '', 'store@example.com', 'localhost', 0, 2525, '', '', 'store@example.com', '');
@@ -175,7 +179,297 @@ BEGIN
 END //
 
 -- ---------------------------------------------------------------- analytics procedures (issue 3)
+-- Windows are counted on OrderDate; "Mo"/"Month" is the calendar month of NOW(). Money is Amount,
+-- open is not closed (no DateClosed). Busy lists give name then Cnt, busiest first.
+CREATE PROCEDURE usp_LaunchVersion()
+BEGIN
+  SELECT Rel FROM tblversion LIMIT 1;
+END //
+
+CREATE PROCEDURE usp_GetBusyLoc24()
+BEGIN
+  SELECT FriendlyName, COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 24 HOUR AND FriendlyName <> ''
+  GROUP BY FriendlyName ORDER BY Cnt DESC, FriendlyName;
+END //
+
+CREATE PROCEDURE usp_GetBusyLocMo()
+BEGIN
+  SELECT FriendlyName, COUNT(*) AS Cnt FROM tblorders WHERE EXTRACT(YEAR_MONTH FROM OrderDate) = EXTRACT(YEAR_MONTH FROM NOW()) AND FriendlyName <> ''
+  GROUP BY FriendlyName ORDER BY Cnt DESC, FriendlyName;
+END //
+
+CREATE PROCEDURE usp_GetDelSlsLast24()
+BEGIN
+  SELECT IFNULL(SUM(Amount), 0) AS Total FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 24 HOUR;
+END //
+
+CREATE PROCEDURE usp_GetDelSlsLast48()
+BEGIN
+  SELECT IFNULL(SUM(Amount), 0) AS Total FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 48 HOUR;
+END //
+
+CREATE PROCEDURE usp_GetDelSlsLast72()
+BEGIN
+  SELECT IFNULL(SUM(Amount), 0) AS Total FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 72 HOUR;
+END //
+
+CREATE PROCEDURE usp_GetDelSlsLast7Day()
+BEGIN
+  SELECT IFNULL(SUM(Amount), 0) AS Total FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 7 DAY;
+END //
+
+CREATE PROCEDURE usp_GetDelSlsLast90Day()
+BEGIN
+  SELECT IFNULL(SUM(Amount), 0) AS Total FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 90 DAY;
+END //
+
+CREATE PROCEDURE usp_GetDelSlsMonth()
+BEGIN
+  SELECT IFNULL(SUM(Amount), 0) AS Total FROM tblorders WHERE EXTRACT(YEAR_MONTH FROM OrderDate) = EXTRACT(YEAR_MONTH FROM NOW());
+END //
+
+CREATE PROCEDURE usp_GetNoDelOpen()
+BEGIN
+  SELECT COUNT(*) AS Cnt FROM tblorders WHERE DateClosed IS NULL;
+END //
+
+CREATE PROCEDURE usp_GetNoDelLast24()
+BEGIN
+  SELECT COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 24 HOUR;
+END //
+
+CREATE PROCEDURE usp_GetNoDelLast48()
+BEGIN
+  SELECT COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 48 HOUR;
+END //
+
+CREATE PROCEDURE usp_GetNoDelLast7Day()
+BEGIN
+  SELECT COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 7 DAY;
+END //
+
+CREATE PROCEDURE usp_GetNoDelMonth()
+BEGIN
+  SELECT COUNT(*) AS Cnt FROM tblorders WHERE EXTRACT(YEAR_MONTH FROM OrderDate) = EXTRACT(YEAR_MONTH FROM NOW());
+END //
+
+CREATE PROCEDURE usp_GetBusyDriver24()
+BEGIN
+  SELECT Driver, COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 24 HOUR AND Driver <> ''
+  GROUP BY Driver ORDER BY Cnt DESC, Driver;
+END //
+
+CREATE PROCEDURE usp_GetBusyDriver48()
+BEGIN
+  SELECT Driver, COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 48 HOUR AND Driver <> ''
+  GROUP BY Driver ORDER BY Cnt DESC, Driver;
+END //
+
+CREATE PROCEDURE usp_GetBusyDriver72()
+BEGIN
+  SELECT Driver, COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 72 HOUR AND Driver <> ''
+  GROUP BY Driver ORDER BY Cnt DESC, Driver;
+END //
+
+CREATE PROCEDURE usp_GetBusyDriver7()
+BEGIN
+  SELECT Driver, COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 7 DAY AND Driver <> ''
+  GROUP BY Driver ORDER BY Cnt DESC, Driver;
+END //
+
+CREATE PROCEDURE usp_GetBusyDriverMo()
+BEGIN
+  SELECT Driver, COUNT(*) AS Cnt FROM tblorders WHERE EXTRACT(YEAR_MONTH FROM OrderDate) = EXTRACT(YEAR_MONTH FROM NOW()) AND Driver <> ''
+  GROUP BY Driver ORDER BY Cnt DESC, Driver;
+END //
+
+CREATE PROCEDURE usp_GetNoFlag24()
+BEGIN
+  SELECT COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 24 HOUR AND Flag = 1;
+END //
+
+CREATE PROCEDURE usp_GetNoFlagMonth()
+BEGIN
+  SELECT COUNT(*) AS Cnt FROM tblorders WHERE EXTRACT(YEAR_MONTH FROM OrderDate) = EXTRACT(YEAR_MONTH FROM NOW()) AND Flag = 1;
+END //
+
+CREATE PROCEDURE usp_GetNoCancel24()
+BEGIN
+  SELECT COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 24 HOUR AND OrdStatus = 'Cancelled';
+END //
+
+CREATE PROCEDURE usp_GetNoCancelMonth()
+BEGIN
+  SELECT COUNT(*) AS Cnt FROM tblorders WHERE EXTRACT(YEAR_MONTH FROM OrderDate) = EXTRACT(YEAR_MONTH FROM NOW()) AND OrdStatus = 'Cancelled';
+END //
+
+CREATE PROCEDURE usp_GetBusyCityMo()
+BEGIN
+  SELECT City, COUNT(*) AS Cnt FROM tblorders WHERE EXTRACT(YEAR_MONTH FROM OrderDate) = EXTRACT(YEAR_MONTH FROM NOW()) AND City <> ''
+  GROUP BY City ORDER BY Cnt DESC, City;
+END //
+
+-- the sectors of the first city usp_GetBusyCityMo lists
+CREATE PROCEDURE usp_GetBusySectorMo()
+BEGIN
+  SELECT Sector, COUNT(*) AS Cnt FROM tblorders WHERE EXTRACT(YEAR_MONTH FROM OrderDate) = EXTRACT(YEAR_MONTH FROM NOW()) AND Sector <> ''
+    AND City = (SELECT City FROM tblorders WHERE EXTRACT(YEAR_MONTH FROM OrderDate) = EXTRACT(YEAR_MONTH FROM NOW()) AND City <> ''
+                GROUP BY City ORDER BY COUNT(*) DESC, City LIMIT 1)
+  GROUP BY Sector ORDER BY Cnt DESC, Sector;
+END //
+
+CREATE PROCEDURE usp_GetAvgSale()
+BEGIN
+  SELECT IFNULL(ROUND(AVG(Amount), 2), 0) AS Total FROM tblorders WHERE EXTRACT(YEAR_MONTH FROM OrderDate) = EXTRACT(YEAR_MONTH FROM NOW());
+END //
+
+CREATE PROCEDURE usp_GetWeather24()
+BEGIN
+  SELECT Conditions, COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 24 HOUR AND Conditions <> ''
+  GROUP BY Conditions ORDER BY Cnt DESC, Conditions;
+END //
+
+CREATE PROCEDURE usp_GetWeather7()
+BEGIN
+  SELECT Conditions, COUNT(*) AS Cnt FROM tblorders WHERE OrderDate >= NOW() - INTERVAL 7 DAY AND Conditions <> ''
+  GROUP BY Conditions ORDER BY Cnt DESC, Conditions;
+END //
 
 -- ---------------------------------------------------------------- user procedures (issue 8)
+CREATE PROCEDURE usp_InsertUser(Username VARCHAR(15), AccessCardNo DOUBLE, SecurityCode INT, Discount DECIMAL(10,2),
+  SuppressInLists INT, HourlyPay DECIMAL(10,2), FullName VARCHAR(30), Commission DECIMAL(10,2), accountStatus VARCHAR(10),
+  manage TINYINT(1), minint INT, clockIn VARCHAR(300), clockOut VARCHAR(300), vacPercent DECIMAL(10,2), vacPay DECIMAL(10,2),
+  daysReqVac DECIMAL(10,2), daysReqSick DECIMAL(10,2), autoprinttcin TINYINT(1), autoprinttcout TINYINT(1), lastVacation DATE,
+  lastSickDay DATE, iTCOver INT, iDefaultDepartment VARCHAR(20), iSalt INT, iHash VARCHAR(255), iSrvRate DECIMAL(10,2),
+  iEmail VARCHAR(75), iAutoTC TINYINT(1), iPath VARCHAR(255), iODDiscount DECIMAL(10,2), iColor VARCHAR(8))
+BEGIN
+  INSERT INTO tblusers (Username, PWR, SecurityCode, Discount, SuppressInLists, HourlyPay, FullName, Commission, AccountStatus,
+    Manage, MinInterval, ClockInComment, ClockOutComment, VacPercent, VacPay, DaysReqVac, DaysReqSick, AutoPrintTCIn,
+    AutoPrintTCOut, LastVac, LastSick, TCOver, DefaultDepartment, Salt, Hash, SrvRate, Email, AutoTC, Img, ODDiscount, ActiveColor)
+  VALUES (Username, AccessCardNo, SecurityCode, Discount, SuppressInLists, HourlyPay, FullName, Commission, accountStatus,
+    manage, minint, clockIn, clockOut, vacPercent, vacPay, daysReqVac, daysReqSick, autoprinttcin,
+    autoprinttcout, lastVacation, lastSickDay, iTCOver, iDefaultDepartment, iSalt, iHash, iSrvRate, iEmail, iAutoTC, iPath, iODDiscount, iColor);
+END //
+
+CREATE PROCEDURE usp_UpdateUserByID(id INT, Username VARCHAR(15), PWR DOUBLE, SecurityCode INT, FullName VARCHAR(30),
+  Commission DECIMAL(10,2), accountStatus VARCHAR(10), iEmail VARCHAR(75), iSalt INT, iHash VARCHAR(255), iRestricted TINYINT(1))
+BEGIN
+  UPDATE tblusers u SET u.Username = Username, u.PWR = PWR, u.SecurityCode = SecurityCode, u.FullName = FullName,
+    u.Commission = Commission, u.AccountStatus = accountStatus, u.Email = iEmail, u.Salt = iSalt, u.Hash = iHash,
+    u.Restricted = iRestricted
+  WHERE u.AutoID = id;
+END //
+
+CREATE PROCEDURE usp_UpdateUP(iUsr VARCHAR(15), iHash VARCHAR(255))
+BEGIN
+  UPDATE tblusers SET Hash = iHash WHERE Username = iUsr;
+END //
+
+CREATE PROCEDURE usp_UpdateAdminPassword(iHash VARCHAR(255))
+BEGIN
+  UPDATE tblusers SET Hash = iHash WHERE Username = 'admin';
+END //
+
+CREATE PROCEDURE usp_DeleteUser(iUser VARCHAR(15), iPass VARCHAR(25))
+BEGIN
+  DELETE FROM tblusers WHERE Username = iUser AND PWR <=> NULLIF(iPass, '');
+END //
+
+CREATE PROCEDURE usp_SelectUsers()
+BEGIN
+  SELECT * FROM tblusers ORDER BY Username;
+END //
+
+CREATE PROCEDURE usp_SelectActiveUsers()
+BEGIN
+  SELECT * FROM tblusers WHERE AccountStatus = 'Active' ORDER BY Username;
+END //
+
+CREATE PROCEDURE usp_SelectActiveUsrDDL()
+BEGIN
+  SELECT Username, FullName FROM tblusers WHERE AccountStatus = 'Active' AND SuppressInLists = 0 ORDER BY Username;
+END //
+
+CREATE PROCEDURE usp_SelectActiveUsrID()
+BEGIN
+  SELECT AutoID, Username FROM tblusers WHERE AccountStatus = 'Active' ORDER BY AutoID;
+END //
+
+CREATE PROCEDURE usp_SelectActiveUsr()
+BEGIN
+  SELECT Username FROM tblusers WHERE AccountStatus = 'Active' ORDER BY Username;
+END //
+
+CREATE PROCEDURE usp_SelectUsersBySecurityLevel(iSecurityLevel INT)
+BEGIN
+  SELECT * FROM tblusers WHERE SecurityCode = iSecurityLevel ORDER BY Username;
+END //
+
+CREATE PROCEDURE usp_SelectUsersBySecurityLevelActive(iSecurityLevel INT)
+BEGIN
+  SELECT * FROM tblusers WHERE SecurityCode = iSecurityLevel AND AccountStatus = 'Active' ORDER BY Username;
+END //
+
+CREATE PROCEDURE usp_SelectUserByID(id INT)
+BEGIN
+  SELECT * FROM tblusers WHERE AutoID = id;
+END //
+
+CREATE PROCEDURE usp_SelectUserByEAC(id DOUBLE)
+BEGIN
+  SELECT * FROM tblusers WHERE PWR = id;
+END //
+
+CREATE PROCEDURE usp_SelectUserByName(iUsr VARCHAR(15))
+BEGIN
+  SELECT * FROM tblusers WHERE Username = iUsr;
+END //
+
+CREATE PROCEDURE usp_SelectUserFullName(iUsr VARCHAR(15))
+BEGIN
+  SELECT FullName FROM tblusers WHERE Username = iUsr;
+END //
+
+CREATE PROCEDURE usp_SelectUserByNameAndHash(iUser VARCHAR(15), iHash VARCHAR(255))
+BEGIN
+  SELECT * FROM tblusers WHERE Username = iUser AND Hash = BINARY iHash;
+END //
+
+CREATE PROCEDURE usp_InsertUserDept(name VARCHAR(20), id INT, rate DECIMAL(10,2))
+BEGIN
+  INSERT INTO tbluserdepts (UserID, Department, Rate) VALUES (id, name, rate);
+END //
+
+CREATE PROCEDURE usp_DeleteUserDepts(id INT)
+BEGIN
+  DELETE FROM tbluserdepts WHERE UserID = id;
+END //
+
+CREATE PROCEDURE usp_DeleteSingleUserDept(name VARCHAR(20), id INT)
+BEGIN
+  DELETE FROM tbluserdepts WHERE Department = name AND UserID = id;
+END //
+
+CREATE PROCEDURE usp_DeleteUserAndUserDepts(iUser VARCHAR(15), id INT)
+BEGIN
+  DELETE FROM tbluserdepts WHERE UserID = id;
+  DELETE FROM tblusers WHERE Username = iUser;
+END //
+
+CREATE PROCEDURE usp_SelectUserDepartmentsByID(id INT)
+BEGIN
+  SELECT Department, Rate FROM tbluserdepts WHERE UserID = id ORDER BY Department;
+END //
+
+CREATE PROCEDURE usp_SelectUsersBelongingToDepartment(name VARCHAR(20))
+BEGIN
+  SELECT u.AutoID, u.Username, u.FullName, d.Rate FROM tblusers u JOIN tbluserdepts d ON d.UserID = u.AutoID
+  WHERE d.Department = name ORDER BY u.Username;
+END //
+
+CREATE PROCEDURE usp_InsertNote(iTag VARCHAR(30), iType VARCHAR(2), iID INT, iNotes LONGTEXT, iDteR DATETIME)
+BEGIN
+  INSERT INTO tblnotes (Tag, Type, RefID, Notes, DteR) VALUES (iTag, iType, iID, iNotes, iDteR);
+END //
 
 DELIMITER ;

@@ -45,9 +45,22 @@ Public Class DataAccess
     End Sub
 
     ''' <summary>
-    ''' Writes a dump of the database to fileName. Not yet implemented: the backup issue brings it.
+    ''' Writes a dump of the database (tables, rows and stored procedures) to fileName with
+    ''' MariaDB's dump client; the password goes through MYSQL_PWD. A failure throws.
     ''' </summary>
     Public Sub BackUP(fileName As String)
-        Throw New NotImplementedException()
+        Dim cs As New MySqlConnectionStringBuilder(connString)
+        Dim psi As New Diagnostics.ProcessStartInfo("mariadb-dump",
+            String.Format("--protocol=tcp -h ""{0}"" -P {1} -u ""{2}"" --routines --single-transaction ""{3}""", cs.Server, cs.Port, cs.UserID, cs.Database))
+        psi.UseShellExecute = False
+        psi.RedirectStandardOutput = True
+        psi.RedirectStandardError = True
+        psi.EnvironmentVariables("MYSQL_PWD") = cs.Password
+        Using p As Diagnostics.Process = Diagnostics.Process.Start(psi), file As IO.Stream = IO.File.Create(fileName)
+            Dim errText = p.StandardError.ReadToEndAsync()
+            p.StandardOutput.BaseStream.CopyTo(file)
+            p.WaitForExit()
+            If p.ExitCode <> 0 Then Throw New InvalidOperationException("Backup failed: " & errText.Result)
+        End Using
     End Sub
 End Class
