@@ -14,7 +14,7 @@ install_missing() {
   command -v Xvfb >/dev/null || need+=(xvfb)
   command -v mariadb-dump >/dev/null || need+=(mariadb-client)
   [ -x /usr/bin/python3 ] || need+=(python3)
-  [ -e /usr/lib/x86_64-linux-gnu/alsa-lib/libasound_module_pcm_file.so ] || [ -e /usr/share/alsa/alsa.conf ] || need+=(libasound2 alsa-utils)
+  ldconfig -p | grep -q libasound.so.2 || need+=(libasound2)
   if [ ${#need[@]} -gt 0 ]; then
     apt-get update -qq
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
@@ -71,6 +71,6 @@ start_smtp() {
 start_display() {
   if [ -z "$DISPLAY" ]; then
     export DISPLAY=:99
-    pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1600x1000x24 >/dev/null 2>&1 & sleep 2; }
+    pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1920x1080x24 >/dev/null 2>&1 & sleep 2; }
   fi
 }

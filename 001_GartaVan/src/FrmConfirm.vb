@@ -8,7 +8,7 @@ Public Class FrmConfirm
     ''' </summary>
     Public iAutoID As Integer = 0
     ''' <summary>
-    ''' True cancels the order; False marks it aged.
+    ''' True closes an aged order; False cancels the order.
     ''' </summary>
     Public aged As Boolean = False
     Private Sub CmdYes_Click(sender As Object, e As EventArgs) Handles cmdyes.Click
@@ -20,9 +20,9 @@ Public Class FrmConfirm
 
                 Dim ord As New ClsOrders(myConnString)
                 If aged = True Then
-                    ord.UpdateOrderCancel(Me.iAutoID)
-                Else
                     ord.UpdateOrderAged(Me.iAutoID)
+                Else
+                    ord.UpdateOrderCancel(Me.iAutoID)
                 End If
 
                 ' Both lists reload only after a successful update, on the MainForm the caller

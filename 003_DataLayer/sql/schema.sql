@@ -22,7 +22,8 @@ CREATE TABLE tblorders (
   Settled DECIMAL(10,2) NOT NULL DEFAULT 0, Ordernote TEXT, SReadNo INT, Conditions VARCHAR(50),
   OrdStatus VARCHAR(20) NOT NULL DEFAULT 'Open', Driver VARCHAR(50), Notes TEXT, LastEdited DATETIME NULL,
   Ack TINYINT(1) NOT NULL DEFAULT 0, IP VARCHAR(50), DBPort INT, DB VARCHAR(50),
-  DateClosed DATETIME NULL, Flag TINYINT(1) NOT NULL DEFAULT 0
+  DateClosed DATETIME NULL, Flag TINYINT(1) NOT NULL DEFAULT 0,
+  ExMin INT NOT NULL DEFAULT 0
 );
 
 CREATE TABLE tblevents (
@@ -176,6 +177,48 @@ END //
 CREATE PROCEDURE usp_UpdateOrderDNSCancel3P(iOrderNo INT)
 BEGIN
   UPDATE tblorders SET OrdStatus = 'Cancelled', Ack = 1, DateAcknowledged = NOW(), LastEdited = NOW() WHERE OrderNo = iOrderNo;
+END //
+
+-- issue 4: the monitoring grids (open: not acknowledged; acknowledged: ReadyFor is the order time
+-- plus the store's extra prep minutes ExMin), one ticket, the ticket update, closing, the store's
+-- acknowledgement.
+CREATE PROCEDURE usp_SelectOrdersForGridView()
+BEGIN
+  SELECT AutoID, OrderDate, OrderType, FriendlyName, A1, A2, City, Ack, OrdStatus FROM tblorders
+  WHERE Ack = 0 AND DateClosed IS NULL ORDER BY OrderDate, AutoID;
+END //
+
+CREATE PROCEDURE usp_SelectOrdersForGridViewAck()
+BEGIN
+  SELECT AutoID, OrderType, OrderDate, OrderDate + INTERVAL ExMin MINUTE AS ReadyFor, ExMin, DateAcknowledged,
+    FriendlyName, A1, A2, Driver, OrdStatus, Ack FROM tblorders
+  WHERE Ack = 1 AND DateClosed IS NULL ORDER BY OrderDate, AutoID;
+END //
+
+CREATE PROCEDURE usp_SelectOrderByAutoID(iAutoID INT)
+BEGIN
+  SELECT * FROM tblorders WHERE AutoID = iAutoID;
+END //
+
+CREATE PROCEDURE usp_UpdateDelivery(iAutoID INT, iDriver VARCHAR(50), iNotes TEXT, iFlag TINYINT(1))
+BEGIN
+  UPDATE tblorders SET Driver = iDriver, Notes = iNotes, Flag = iFlag, LastEdited = NOW(), Ack = 1,
+    DateAcknowledged = IFNULL(DateAcknowledged, NOW()) WHERE AutoID = iAutoID;
+END //
+
+CREATE PROCEDURE usp_UpdateOrderCancel(iAutoID INT)
+BEGIN
+  UPDATE tblorders SET OrdStatus = 'Cancelled', DateClosed = NOW(), LastEdited = NOW() WHERE AutoID = iAutoID;
+END //
+
+CREATE PROCEDURE usp_UpdateOrderAged(iAutoID INT)
+BEGIN
+  UPDATE tblorders SET DateClosed = NOW(), LastEdited = NOW() WHERE AutoID = iAutoID;
+END //
+
+CREATE PROCEDURE usp_UpdateOrderDNS(iOrderNo INT)
+BEGIN
+  UPDATE tblorders SET Ack = 1, DateAcknowledged = NOW(), LastEdited = NOW() WHERE OrderNo = iOrderNo;
 END //
 
 -- ---------------------------------------------------------------- analytics procedures (issue 3)

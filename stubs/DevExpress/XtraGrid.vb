@@ -1,12 +1,46 @@
 ' Stand-in for DevExpress (DevExpress.XtraGrid and the grid's repository editor) written for GartaVan: only what its files use.
 Namespace XtraGrid
 
+    ''' <summary>Shows its MainView in a DataGridView, under a caption line with the view's group panel text.</summary>
     Public Class GridControl
         Inherits UserControl
         Implements ISupportInitialize
-        Public Property DataSource As Object
-        Public Property MainView As Views.Base.BaseView
+        Private _dataSource As Object
+        Private _mainView As Views.Base.BaseView
+        Friend ReadOnly Caption As New Label With {.Dock = DockStyle.Top, .Height = 22, .TextAlign = ContentAlignment.MiddleLeft, .Visible = False}
+        Friend ReadOnly Table As New DataGridView With {.Dock = DockStyle.Fill, .VirtualMode = True, .ReadOnly = True,
+            .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .AllowUserToResizeRows = False, .RowHeadersVisible = False,
+            .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .BackgroundColor = Color.White}
         Public ReadOnly Property ViewCollection As New List(Of Views.Base.BaseView)
+
+        Public Sub New()
+            Controls.Add(Table)
+            Controls.Add(Caption)
+            ' Clicks land on the inner table; the grid raises them as its own.
+            AddHandler Table.DoubleClick, Sub(s, e) OnDoubleClick(e)
+            AddHandler Table.MouseDoubleClick, Sub(s, e) OnMouseDoubleClick(e)
+        End Sub
+
+        ''' <summary>The data the MainView shows (a DataTable); setting it reloads the view.</summary>
+        Public Property DataSource As Object
+            Get
+                Return _dataSource
+            End Get
+            Set(value As Object)
+                _dataSource = value
+                If _mainView IsNot Nothing Then _mainView.DataChanged()
+            End Set
+        End Property
+
+        Public Property MainView As Views.Base.BaseView
+            Get
+                Return _mainView
+            End Get
+            Set(value As Views.Base.BaseView)
+                _mainView = value
+                If value IsNot Nothing Then value.Attach(Me)
+            End Set
+        End Property
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -18,14 +52,60 @@ End Namespace
 
 Namespace XtraGrid.Columns
 
+    ''' <summary>A column of a GridView; Apply shows its settings on the table column it owns.</summary>
     Public Class GridColumn
+        Private _caption As String
+        Private _visible As Boolean = True
+        Friend Col As DataGridViewColumn
         Public Property FieldName As String
-        Public Property Caption As String
-        Public Property Visible As Boolean = True
         Public ReadOnly Property AppearanceCell As New Utils.AppearanceObject
         Public ReadOnly Property AppearanceHeader As New Utils.AppearanceObject
         Public ReadOnly Property DisplayFormat As New Utils.FormatInfo
         Public Property ColumnEdit As XtraEditors.Repository.RepositoryItem
+
+        Public Sub New()
+            AddHandler AppearanceCell.Changed, Sub() Apply()
+            AddHandler AppearanceHeader.Changed, Sub() Apply()
+        End Sub
+
+        Public Property Caption As String
+            Get
+                Return _caption
+            End Get
+            Set(value As String)
+                _caption = value
+                Apply()
+            End Set
+        End Property
+
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value
+                Apply()
+            End Set
+        End Property
+
+        Friend Sub Apply()
+            If Col Is Nothing Then Return
+            Col.HeaderText = If(_caption, FieldName)
+            Col.Visible = _visible
+            Col.DefaultCellStyle.Font = AppearanceCell.Font
+            Col.DefaultCellStyle.Alignment = Align(AppearanceCell.TextOptions.HAlignment)
+            Col.HeaderCell.Style.Font = AppearanceHeader.Font
+            Col.HeaderCell.Style.Alignment = Align(AppearanceHeader.TextOptions.HAlignment)
+        End Sub
+
+        Private Shared Function Align(h As Utils.HorzAlignment) As DataGridViewContentAlignment
+            Select Case h
+                Case Utils.HorzAlignment.Near : Return DataGridViewContentAlignment.MiddleLeft
+                Case Utils.HorzAlignment.Center : Return DataGridViewContentAlignment.MiddleCenter
+                Case Utils.HorzAlignment.Far : Return DataGridViewContentAlignment.MiddleRight
+            End Select
+            Return DataGridViewContentAlignment.NotSet
+        End Function
     End Class
 
     Public Class GridColumnCollection
@@ -47,6 +127,14 @@ Namespace XtraGrid.Views.Base
         Inherits Component
         Implements ISupportInitialize
         Public Property Name As String
+
+        ''' <summary>The view becomes the grid's MainView.</summary>
+        Friend Overridable Sub Attach(grid As GridControl)
+        End Sub
+
+        ''' <summary>The grid's DataSource was set.</summary>
+        Friend Overridable Sub DataChanged()
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -70,10 +158,12 @@ Namespace XtraGrid.Views.Grid
     Public Class RowCellStyleEventArgs
         Inherits EventArgs
         Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As Columns.GridColumn
         Public ReadOnly Property Appearance As Utils.AppearanceObject
 
-        Public Sub New(rowHandle As Integer, appearance As Utils.AppearanceObject)
+        Public Sub New(rowHandle As Integer, column As Columns.GridColumn, appearance As Utils.AppearanceObject)
             Me.RowHandle = rowHandle
+            Me.Column = column
             Me.Appearance = appearance
         End Sub
     End Class
@@ -135,10 +225,16 @@ Namespace XtraGrid.Views.Grid
         Public Property EnableAppearanceOddRow As Boolean
     End Class
 
-    ''' <summary>The rows and columns of a GridControl. Only its surface is here so far; the grid's
-    ''' behaviour is added separately.</summary>
+    ''' <summary>The rows and columns of a GridControl: a column per column of the DataSource table, and
+    ''' the shown rows, which row handles index.</summary>
     Public Class GridView
         Inherits Base.BaseView
+        Private _grid As GridControl
+        Private _groupPanelText As String
+        Private _rowHeight As Integer = -1
+        Private table As DataTable
+        Private ReadOnly shown As New List(Of DataRow)
+        Private focused As Integer = Integer.MinValue
 
         Public Event ColumnFilterChanged(sender As Object, e As EventArgs)
         Public Event FocusedRowChanged(sender As Object, e As Base.FocusedRowChangedEventArgs)
@@ -150,30 +246,131 @@ Namespace XtraGrid.Views.Grid
         Public ReadOnly Property Columns As New Columns.GridColumnCollection
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior
         Public ReadOnly Property OptionsView As New GridOptionsView
+
         Public Property GridControl As GridControl
+            Get
+                Return _grid
+            End Get
+            Set(value As GridControl)
+                If value IsNot Nothing Then value.MainView = Me
+            End Set
+        End Property
+
         Public Property GroupPanelText As String
+            Get
+                Return _groupPanelText
+            End Get
+            Set(value As String)
+                _groupPanelText = value
+                If _grid IsNot Nothing Then _grid.Caption.Text = value : _grid.Caption.Visible = value <> ""
+            End Set
+        End Property
+
         Public Property RowHeight As Integer
+            Get
+                Return _rowHeight
+            End Get
+            Set(value As Integer)
+                _rowHeight = value
+                If _grid Is Nothing OrElse value <= 0 Then Return
+                _grid.Table.RowTemplate.Height = value
+                For Each r As DataGridViewRow In _grid.Table.Rows
+                    r.Height = value
+                Next
+            End Set
+        End Property
 
         Public ReadOnly Property RowCount As Integer
             Get
-                Throw New NotImplementedException()
+                Return shown.Count
             End Get
         End Property
 
-        Public Sub BestFitColumns()
-            Throw New NotImplementedException()
+        Friend Overrides Sub Attach(grid As GridControl)
+            If grid Is _grid Then Return
+            _grid = grid
+            Dim t = grid.Table
+            AddHandler t.CellValueNeeded, Sub(s, e) e.Value = GetRowCellDisplayText(e.RowIndex, t.Columns(e.ColumnIndex).Tag)
+            AddHandler t.CellFormatting, AddressOf FormatCell
+            AddHandler t.CurrentCellChanged, Sub() If t.CurrentCell IsNot Nothing Then SetFocusedRow(t.CurrentCell.RowIndex)
+            AddHandler t.GotFocus, Sub(s, e) RaiseEvent GotFocus(Me, e)
+            GroupPanelText = _groupPanelText
         End Sub
 
+        ''' <summary>Makes a column per table column when there are none, and shows the rows.</summary>
+        Friend Overrides Sub DataChanged()
+            Dim t = _grid.Table
+            table = TryCast(_grid.DataSource, DataTable)
+            If table IsNot Nothing AndAlso Columns.Count = 0 Then
+                For Each c As DataColumn In table.Columns
+                    Columns.Add(New Columns.GridColumn With {.FieldName = c.ColumnName})
+                Next
+            End If
+            t.RowCount = 0
+            t.Columns.Clear()
+            For Each c In Columns
+                c.Col = New DataGridViewTextBoxColumn With {.Tag = c, .SortMode = DataGridViewColumnSortMode.NotSortable}
+                t.Columns.Add(c.Col)
+                c.Apply()
+            Next
+            ShowRows()
+        End Sub
+
+        ''' <summary>Fills the shown-rows list from the table and focuses the first row.</summary>
+        Private Sub ShowRows()
+            Dim t = _grid.Table
+            shown.Clear()
+            If table IsNot Nothing Then shown.AddRange(table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted))
+            focused = Integer.MinValue
+            t.RowCount = 0
+            If _rowHeight > 0 Then t.RowTemplate.Height = _rowHeight
+            If t.Columns.Count > 0 Then t.RowCount = shown.Count
+            Dim first = t.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+            If shown.Count > 0 AndAlso first IsNot Nothing AndAlso t.CurrentCell Is Nothing Then t.CurrentCell = t(first.Index, 0)
+            If shown.Count > 0 Then SetFocusedRow(0)
+        End Sub
+
+        Private Sub SetFocusedRow(rowHandle As Integer)
+            If rowHandle = focused Then Return
+            focused = rowHandle
+            RaiseEvent FocusedRowChanged(Me, New Base.FocusedRowChangedEventArgs(rowHandle))
+        End Sub
+
+        ''' <summary>Lets RowCellStyle colour each cell as it is drawn.</summary>
+        Private Sub FormatCell(sender As Object, e As DataGridViewCellFormattingEventArgs)
+            If e.RowIndex < 0 OrElse e.RowIndex >= shown.Count Then Return
+            Dim a As New Utils.AppearanceObject
+            RaiseEvent RowCellStyle(Me, New RowCellStyleEventArgs(e.RowIndex, _grid.Table.Columns(e.ColumnIndex).Tag, a))
+            If Not a.BackColor.IsEmpty Then e.CellStyle.BackColor = a.BackColor
+            If Not a.ForeColor.IsEmpty Then e.CellStyle.ForeColor = a.ForeColor
+        End Sub
+
+        Public Sub BestFitColumns()
+            If _grid Is Nothing Then Return
+            For Each c In Columns
+                c.Apply()
+            Next
+            _grid.Table.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+        End Sub
+
+        ''' <summary>The row shown at rowHandle, or Nothing.</summary>
         Public Function GetDataRow(rowHandle As Integer) As DataRow
-            Throw New NotImplementedException()
+            Return If(rowHandle >= 0 AndAlso rowHandle < shown.Count, shown(rowHandle), Nothing)
         End Function
 
+        ''' <summary>The cell's value as shown: through the column's DisplayFormat, "" for no value.</summary>
         Public Function GetRowCellDisplayText(rowHandle As Integer, column As Columns.GridColumn) As String
-            Throw New NotImplementedException()
+            Dim v = GetRowCellValue(rowHandle, column.FieldName)
+            If v Is Nothing OrElse IsDBNull(v) Then Return ""
+            If column.DisplayFormat.FormatType <> Utils.FormatType.None AndAlso TypeOf v Is IFormattable Then
+                Return DirectCast(v, IFormattable).ToString(column.DisplayFormat.FormatString, Nothing)
+            End If
+            Return v.ToString()
         End Function
 
         Public Function GetRowCellValue(rowHandle As Integer, fieldName As String) As Object
-            Throw New NotImplementedException()
+            Dim r = GetDataRow(rowHandle)
+            Return If(r Is Nothing, Nothing, r(fieldName))
         End Function
     End Class
 
