@@ -4,6 +4,8 @@ ROOT="$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)"
 RUN="$ROOT/run"
 mkdir -p "$RUN"
 export MONO_IOMAP=all
+# The program formats and reads dates the US way (FrmFileMdiDBK looks for "12:00:00 AM").
+export LANG=en_US.UTF-8
 export ALSA_CONFIG_PATH="$ROOT/stubs/alsa/asound.conf"
 export GARTAVAN_SOUND="$RUN/sound.raw"
 

@@ -1,0 +1,125 @@
+''' <summary>J4-J7 delivery monitoring, through Monitoring > Monitor Deliveries (FrmOrders) and its dialogs.</summary>
+<TestFixture>
+Public Class MonitoringTests
+    Private main As FrmMain
+    Private answers As DialogAnswerer
+
+    <SetUp>
+    Public Sub SetUp()
+        UseTestDatabase()
+        Exec("DELETE FROM tblorders") : Exec("DELETE FROM tblorders", StoreConnString)
+        Exec("DELETE FROM tblevents") : Exec("UPDATE tblcr SET Audio = ''")
+    End Sub
+
+    <TearDown>
+    Public Sub TearDown()
+        answers?.Dispose()
+        main?.Dispose()
+    End Sub
+
+    ''' <summary>An order placed minutesAgo minutes ago (OrderNo id + 500), its store the 3307 server.</summary>
+    Private Sub AddOrder(id As Integer, minutesAgo As Integer, ack As Integer, Optional status As String = "Open", Optional conn As String = Nothing)
+        Exec(String.Format("INSERT INTO tblorders (AutoID, OrderNo, OrderType, OrderDate, FriendlyName, A1, City, Ack, OrdStatus, IP, DBPort, DB) " &
+            "VALUES ({0}, {0} + 500, 'Delivery', NOW() - INTERVAL {1} MINUTE, 'Pizza Nova', '1 King St', 'Toronto', {2}, '{3}', '127.0.0.1', 3307, '{4}')",
+            id, minutesAgo, ack, status, DbName), conn)
+    End Sub
+
+    ''' <summary>Opens the monitor from the main window's ribbon; FrmConfirm and FrmCloseMonitoring get Yes.</summary>
+    Private Function OpenMonitoring() As FrmOrders
+        answers = New DialogAnswerer(Sub(f)
+                                         Dim yes = If(TryCast(f, FrmConfirm)?.cmdyes, TryCast(f, FrmCloseMonitoring)?.cmdYes)
+                                         If yes Is Nothing Then f.Close() Else yes.PerformClick()
+                                     End Sub)
+        main = New FrmMain
+        main.Show() : Pump()
+        ClickRibbon(main, "Monitor Deliveries")
+        Return main.MdiChildren.OfType(Of FrmOrders).Single()
+    End Function
+
+    <Test>
+    Public Sub MonitorShowsGridsCountsAgeColoursPlaysAlertAndLogsOpenAndClose()
+        Dim wav = IO.Path.Combine(IO.Path.GetTempPath(), "gartavan-alert.wav")
+        Using w As New IO.BinaryWriter(IO.File.Create(wav))
+            w.Write("RIFF".ToCharArray()) : w.Write(4036) : w.Write("WAVEfmt ".ToCharArray()) : w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1))
+            w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8)) : w.Write("data".ToCharArray()) : w.Write(4000) : w.Write(New Byte(3999) {})
+        End Using
+        Exec("UPDATE tblcr SET Audio = '" & wav & "'")
+        AddOrder(1, 5, 0) : AddOrder(2, 40, 0, "Cancelled")
+        AddOrder(3, 5, 1) : AddOrder(4, 17, 1) : AddOrder(5, 25, 1) : AddOrder(6, 180, 1) : AddOrder(7, 5, 1, "Cancelled")
+        AddOrder(8, 5, 1) : Exec("UPDATE tblorders SET DateClosed = NOW() WHERE AutoID = 8")
+        Dim o = OpenMonitoring()
+        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"2", "5"}))
+        Dim colours As New Dictionary(Of Integer, Color)
+        AddHandler o.dgvack.RowCellStyle, Sub(s, e) colours(o.dgvack.GetRowCellValue(e.RowHandle, "AutoID")) = e.Appearance.BackColor
+        o.gridack.Refresh() : Pump()
+        Assert.That(Enumerable.Range(3, 5).Select(Function(id) colours(id)), [Is].EqualTo({Color.Lavender, Color.Yellow, Color.Red, Color.Purple, Color.Tan}))
+
+        Dim sound As New IO.FileInfo(Environment.GetEnvironmentVariable("GARTAVAN_SOUND"))
+        Dim before = If(sound.Exists, sound.Length, 0)
+        o.Timer2.Interval = 100
+        For i = 1 To 30
+            Pump(10) : sound.Refresh()
+            If sound.Exists AndAlso sound.Length > before Then Exit For
+        Next
+        Assert.That(sound.Length, [Is].GreaterThan(before))
+
+        o.tspRefresh.PerformClick()
+        o.tspHelp.PerformClick()
+        Assert.That(Application.OpenForms.OfType(Of FrmHelp).Single().Label1.Text, [Is].Not.Empty)
+        Application.OpenForms.OfType(Of FrmHelp).Single().cmdOK.PerformClick()
+        o.tspExit.PerformClick() : Pump()
+        Assert.That(o.IsDisposed)
+        Assert.That(answers.Seen, [Is].EqualTo({"FrmCloseMonitoring"}))
+        Assert.That(Exec("SELECT GROUP_CONCAT(Event ORDER BY AutoID) FROM tblevents"),
+                    [Is].EqualTo("Opened Delivery Monitoring,Opened Delivery Monitoring,Closed Delivery Monitoring"))
+    End Sub
+
+    <Test>
+    Public Sub AcknowledgeMarksTheStoreOrderAndMovesTheTicketRight()
+        AddOrder(1, 5, 0) : AddOrder(1, 5, 0, conn:=StoreConnString)
+        Dim o = OpenMonitoring()
+        o.tspAck.PerformClick() : Pump()
+        Dim t = Application.OpenForms.OfType(Of FrmOrdAck).Single()
+        t.txtDriver.Text = "Sam"
+        t.cmdAcknowledge.PerformClick() : Pump()
+        Assert.That(Exec("SELECT Ack FROM tblorders WHERE OrderNo = 501", StoreConnString), [Is].EqualTo(True))
+        Assert.That(Exec("SELECT Driver FROM tblorders WHERE AutoID = 1"), [Is].EqualTo("Sam"))
+        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"0", "1"}))
+    End Sub
+
+    <Test>
+    Public Sub UpdateSavesDriverAndNotes()
+        AddOrder(1, 5, 1)
+        Dim o = OpenMonitoring()
+        o.tspUpdate.PerformClick() : Pump()
+        Dim t = Application.OpenForms.OfType(Of FrmOrdAck).Single()
+        t.txtDriver.Text = "Ria" : t.txtNotes.Text = "Gate code 12"
+        t.cmdOK.PerformClick() : Pump()
+        Assert.That(Exec("SELECT CONCAT(Driver, '/', Notes, '/', Flag) FROM tblorders"), [Is].EqualTo("Ria/Gate code 12/1"))
+    End Sub
+
+    <Test>
+    Public Sub ClosingStaleAcknowledgedThenCancelledOrderRemovesBoth()
+        AddOrder(1, 5, 0, "Cancelled") : AddOrder(2, 180, 1)
+        Dim o = OpenMonitoring()
+        ' The load leaves the acknowledged grid's first row (the stale order) selected.
+        o.tspClose.PerformClick() : Pump()
+        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"1", "0"}))
+        ' That reload selects the open grid's cancelled order.
+        o.tspClose.PerformClick() : Pump()
+        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"0", "0"}))
+        Assert.That(answers.Seen, [Is].EqualTo({"FrmConfirm", "FrmConfirm"}))
+        Assert.That(Exec("SELECT GROUP_CONCAT(OrdStatus ORDER BY AutoID) FROM tblorders WHERE DateClosed IS NOT NULL"), [Is].EqualTo("Cancelled,Open"))
+    End Sub
+
+    <Test>
+    Public Sub FreshAcknowledgedOrderCanNeitherBeClosedNorAcknowledged()
+        AddOrder(1, 180, 1) : AddOrder(2, 30, 1) : AddOrder(3, 5, 0)
+        Dim o = OpenMonitoring()
+        Assert.That({o.tspClose.Enabled, o.tspAck.Enabled}, [Is].EqualTo({True, False}))
+        Dim table = AllControls(o.gridack).OfType(Of DataGridView).Single()
+        table.CurrentCell = table(0, 1)
+        Assert.That(o.txtRecord.Text, [Is].EqualTo("2"))
+        Assert.That({o.tspClose.Enabled, o.tspAck.Enabled}, [Is].EqualTo({False, False}))
+    End Sub
+End Class
