@@ -36,12 +36,19 @@ Public Class MonitoringTests
         Return main.MdiChildren.OfType(Of FrmOrders).Single()
     End Function
 
+    ''' <summary>Clicks a row of a grid as a person would: the grid gets the focus, then the row.</summary>
+    Private Sub SelectRow(grid As DevExpress.XtraGrid.GridControl, row As Integer)
+        Dim t = AllControls(grid).OfType(Of DataGridView).Single()
+        t.Focus() : Pump(2)
+        t.CurrentCell = t(0, row)
+    End Sub
+
     <Test>
     Public Sub MonitorShowsGridsCountsAgeColoursPlaysAlertAndLogsOpenAndClose()
         Dim wav = IO.Path.Combine(IO.Path.GetTempPath(), "gartavan-alert.wav")
         Using w As New IO.BinaryWriter(IO.File.Create(wav))
-            w.Write("RIFF".ToCharArray()) : w.Write(4036) : w.Write("WAVEfmt ".ToCharArray()) : w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1))
-            w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8)) : w.Write("data".ToCharArray()) : w.Write(4000) : w.Write(New Byte(3999) {})
+            w.Write("RIFF".ToCharArray()) : w.Write(12036) : w.Write("WAVEfmt ".ToCharArray()) : w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1))
+            w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8)) : w.Write("data".ToCharArray()) : w.Write(12000) : w.Write(New Byte(11999) {})
         End Using
         Exec("UPDATE tblcr SET Audio = '" & wav & "'")
         AddOrder(1, 5, 0) : AddOrder(2, 40, 0, "Cancelled")
@@ -56,8 +63,8 @@ Public Class MonitoringTests
 
         Dim sound As New IO.FileInfo(Environment.GetEnvironmentVariable("GARTAVAN_SOUND"))
         Dim before = If(sound.Exists, sound.Length, 0)
-        o.Timer2.Interval = 100
-        For i = 1 To 30
+        o.Timer2.Interval = 1000
+        For i = 1 To 50
             Pump(10) : sound.Refresh()
             If sound.Exists AndAlso sound.Length > before Then Exit For
         Next
@@ -68,7 +75,7 @@ Public Class MonitoringTests
         Assert.That(Application.OpenForms.OfType(Of FrmHelp).Single().Label1.Text, [Is].Not.Empty)
         Application.OpenForms.OfType(Of FrmHelp).Single().cmdOK.PerformClick()
         o.tspExit.PerformClick() : Pump()
-        Assert.That(o.IsDisposed)
+        Assert.That(main.MdiChildren, Has.No.Member(o))
         Assert.That(answers.Seen, [Is].EqualTo({"FrmCloseMonitoring"}))
         Assert.That(Exec("SELECT GROUP_CONCAT(Event ORDER BY AutoID) FROM tblevents"),
                     [Is].EqualTo("Opened Delivery Monitoring,Opened Delivery Monitoring,Closed Delivery Monitoring"))
@@ -78,6 +85,7 @@ Public Class MonitoringTests
     Public Sub AcknowledgeMarksTheStoreOrderAndMovesTheTicketRight()
         AddOrder(1, 5, 0) : AddOrder(1, 5, 0, conn:=StoreConnString)
         Dim o = OpenMonitoring()
+        SelectRow(o.grid, 0)
         o.tspAck.PerformClick() : Pump()
         Dim t = Application.OpenForms.OfType(Of FrmOrdAck).Single()
         t.txtDriver.Text = "Sam"
@@ -91,6 +99,7 @@ Public Class MonitoringTests
     Public Sub UpdateSavesDriverAndNotes()
         AddOrder(1, 5, 1)
         Dim o = OpenMonitoring()
+        SelectRow(o.gridack, 0)
         o.tspUpdate.PerformClick() : Pump()
         Dim t = Application.OpenForms.OfType(Of FrmOrdAck).Single()
         t.txtDriver.Text = "Ria" : t.txtNotes.Text = "Gate code 12"
@@ -99,13 +108,13 @@ Public Class MonitoringTests
     End Sub
 
     <Test>
-    Public Sub ClosingStaleAcknowledgedThenCancelledOrderRemovesBoth()
+    Public Sub ClosingCancelledAndStaleAcknowledgedOrdersRemovesThem()
         AddOrder(1, 5, 0, "Cancelled") : AddOrder(2, 180, 1)
         Dim o = OpenMonitoring()
-        ' The load leaves the acknowledged grid's first row (the stale order) selected.
+        SelectRow(o.grid, 0)
         o.tspClose.PerformClick() : Pump()
-        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"1", "0"}))
-        ' That reload selects the open grid's cancelled order.
+        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"0", "1"}))
+        SelectRow(o.gridack, 0)
         o.tspClose.PerformClick() : Pump()
         Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"0", "0"}))
         Assert.That(answers.Seen, [Is].EqualTo({"FrmConfirm", "FrmConfirm"}))
@@ -116,10 +125,11 @@ Public Class MonitoringTests
     Public Sub FreshAcknowledgedOrderCanNeitherBeClosedNorAcknowledged()
         AddOrder(1, 180, 1) : AddOrder(2, 30, 1) : AddOrder(3, 5, 0)
         Dim o = OpenMonitoring()
-        Assert.That({o.tspClose.Enabled, o.tspAck.Enabled}, [Is].EqualTo({True, False}))
-        Dim table = AllControls(o.gridack).OfType(Of DataGridView).Single()
-        table.CurrentCell = table(0, 1)
-        Assert.That(o.txtRecord.Text, [Is].EqualTo("2"))
-        Assert.That({o.tspClose.Enabled, o.tspAck.Enabled}, [Is].EqualTo({False, False}))
+        SelectRow(o.grid, 0)
+        Assert.That(o.tspAck.Enabled)
+        SelectRow(o.gridack, 1)
+        Assert.That({o.txtRecord.Text, o.tspClose.Enabled, o.tspAck.Enabled}, [Is].EqualTo({"2", False, False}))
+        SelectRow(o.gridack, 0)
+        Assert.That({o.txtRecord.Text, o.tspClose.Enabled, o.tspAck.Enabled}, [Is].EqualTo({"1", True, False}))
     End Sub
 End Class

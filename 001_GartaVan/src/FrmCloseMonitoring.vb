@@ -11,7 +11,9 @@ Public Class FrmCloseMonitoring
         ' Runs after the orders form is closed; this form stays open until any error prompt is
         ' dismissed.
         RecordEventClose()
-        Me.Close()
+        ' Mono ignores MainForm.Close() while this dialog is modal, so Yes is returned and the
+        ' monitor closes itself.
+        Me.DialogResult = DialogResult.Yes
     End Sub
 
     Private Sub CmdNo_Click(sender As Object, e As EventArgs) Handles cmdNo.Click

@@ -205,7 +205,7 @@ Public Class FrmOrders
     Private Sub TspExit_Click(sender As Object, e As EventArgs) Handles tspExit.Click
         Dim frm As New FrmCloseMonitoring
         frm.MainForm = Me
-        frm.ShowDialog()
+        If frm.ShowDialog() = DialogResult.Yes Then Me.Close()
         Exit Sub
     End Sub
 

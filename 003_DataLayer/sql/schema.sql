@@ -89,6 +89,13 @@ BEGIN
   VALUES (NOW(), iEventType, iModule, iEvent, iDeliveryNo, iMachine);
 END //
 
+-- issue 5: the event log, newest first
+CREATE PROCEDURE usp_SelectEvents()
+BEGIN
+  SELECT AutoID, TransDate, EventType, Module, Event, DeliveryNo, Machine, Acknowledged, AcknowledgedBy FROM tblevents
+  ORDER BY TransDate DESC, AutoID DESC;
+END //
+
 -- issue 9: error lists are events of type Error from the Online or SP module; partial is the
 -- latest 100.
 CREATE PROCEDURE usp_SelectEventsOnlineErrors()
@@ -137,6 +144,18 @@ BEGIN
 END //
 
 -- ---------------------------------------------------------------- order procedures (issues 3, 4, 5, 9)
+-- issue 5: the grid views, newest first: 1 open (not closed, not cancelled), 2 cancelled, 3 closed
+-- (not cancelled), 4 flagged
+CREATE PROCEDURE usp_SelectOrders(iMethod INT)
+BEGIN
+  SELECT AutoID, OrderNo, OrderType, OrderDate, DateReceived, DateAcknowledged, OrdStatus, StoreID, FriendlyName,
+    CompanyName, Firstname, Lastname, A1, A2, City, PC, Phone, Amount, DeliveryFee, Settled, Conditions, Driver,
+    Notes, SReadNo, LastEdited FROM tblorders
+  WHERE CASE iMethod WHEN 1 THEN DateClosed IS NULL AND OrdStatus <> 'Cancelled' WHEN 2 THEN OrdStatus = 'Cancelled'
+    WHEN 3 THEN DateClosed IS NOT NULL AND OrdStatus <> 'Cancelled' WHEN 4 THEN Flag = 1 ELSE FALSE END
+  ORDER BY OrderDate DESC, AutoID DESC;
+END //
+
 -- issue 9
 CREATE PROCEDURE usp_SelectOrdersByPhoneNumber(pn VARCHAR(20))
 BEGIN

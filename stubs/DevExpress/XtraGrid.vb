@@ -234,6 +234,7 @@ Namespace XtraGrid.Views.Grid
         Private _rowHeight As Integer = -1
         Private table As DataTable
         Private ReadOnly shown As New List(Of DataRow)
+        Private ReadOnly filters As New Dictionary(Of Columns.GridColumn, Object)
         Private focused As Integer = Integer.MinValue
 
         Public Event ColumnFilterChanged(sender As Object, e As EventArgs)
@@ -294,7 +295,29 @@ Namespace XtraGrid.Views.Grid
             AddHandler t.CellFormatting, AddressOf FormatCell
             AddHandler t.CurrentCellChanged, Sub() If t.CurrentCell IsNot Nothing Then SetFocusedRow(t.CurrentCell.RowIndex)
             AddHandler t.GotFocus, Sub(s, e) RaiseEvent GotFocus(Me, e)
+            ' The column filter: a right-click picks the cell, its menu filters by the cell's value or clears.
+            AddHandler t.CellMouseDown, Sub(s, e) If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then t.CurrentCell = t(e.ColumnIndex, e.RowIndex)
+            t.ContextMenuStrip = New ContextMenuStrip
+            Dim byValue = t.ContextMenuStrip.Items.Add("Filter by this value", Nothing, Sub() SetFilter(t.CurrentCell))
+            Dim clear = t.ContextMenuStrip.Items.Add("Clear filter", Nothing, Sub() SetFilter(Nothing))
+            AddHandler t.ContextMenuStrip.Opening, Sub()
+                                                       byValue.Enabled = t.CurrentCell IsNot Nothing
+                                                       clear.Enabled = filters.Count > 0
+                                                   End Sub
             GroupPanelText = _groupPanelText
+        End Sub
+
+        ''' <summary>Shows only the rows holding the cell's value in its column, besides any filter already
+        ''' set; Nothing clears the filter.</summary>
+        Private Sub SetFilter(cell As DataGridViewCell)
+            If cell Is Nothing Then
+                filters.Clear()
+            Else
+                Dim c As Columns.GridColumn = cell.OwningColumn.Tag
+                filters(c) = GetRowCellValue(cell.RowIndex, c.FieldName)
+            End If
+            ShowRows()
+            RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>Makes a column per table column when there are none, and shows the rows.</summary>
@@ -302,6 +325,7 @@ Namespace XtraGrid.Views.Grid
             Dim t = _grid.Table
             table = TryCast(_grid.DataSource, DataTable)
             If table IsNot Nothing AndAlso Columns.Count = 0 Then
+                filters.Clear()
                 For Each c As DataColumn In table.Columns
                     Columns.Add(New Columns.GridColumn With {.FieldName = c.ColumnName})
                 Next
@@ -316,11 +340,12 @@ Namespace XtraGrid.Views.Grid
             ShowRows()
         End Sub
 
-        ''' <summary>Fills the shown-rows list from the table and focuses the first row.</summary>
+        ''' <summary>Fills the shown-rows list from the table's rows that pass the filter and focuses the first row.</summary>
         Private Sub ShowRows()
             Dim t = _grid.Table
             shown.Clear()
-            If table IsNot Nothing Then shown.AddRange(table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted))
+            If table IsNot Nothing Then shown.AddRange(table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso
+                filters.All(Function(f) Equals(r(f.Key.FieldName), f.Value))))
             focused = Integer.MinValue
             t.RowCount = 0
             If _rowHeight > 0 Then t.RowTemplate.Height = _rowHeight
@@ -358,10 +383,13 @@ Namespace XtraGrid.Views.Grid
             Return If(rowHandle >= 0 AndAlso rowHandle < shown.Count, shown(rowHandle), Nothing)
         End Function
 
-        ''' <summary>The cell's value as shown: through the column's DisplayFormat, "" for no value.</summary>
+        ''' <summary>The cell's value as shown: through the column editor's mask when it is the display format,
+        ''' else the column's DisplayFormat, "" for no value.</summary>
         Public Function GetRowCellDisplayText(rowHandle As Integer, column As Columns.GridColumn) As String
             Dim v = GetRowCellValue(rowHandle, column.FieldName)
             If v Is Nothing OrElse IsDBNull(v) Then Return ""
+            Dim edit = TryCast(column.ColumnEdit, XtraEditors.Repository.RepositoryItemTextEdit)
+            If edit IsNot Nothing AndAlso edit.Mask.UseMaskAsDisplayFormat AndAlso edit.Mask.MaskType = XtraEditors.Mask.MaskType.Simple Then Return edit.Mask.Format(v.ToString())
             If column.DisplayFormat.FormatType <> Utils.FormatType.None AndAlso TypeOf v Is IFormattable Then
                 Return DirectCast(v, IFormattable).ToString(column.DisplayFormat.FormatString, Nothing)
             End If
@@ -387,6 +415,26 @@ Namespace XtraEditors.Mask
         Public Property EditMask As String = ""
         Public Property MaskType As MaskType
         Public Property UseMaskAsDisplayFormat As Boolean
+
+        ''' <summary>The text through EditMask: 0 and 9 take the next digit, L the next letter, A the next
+        ''' letter or digit (other characters of the text are passed over), \ escapes, the rest is shown
+        ''' as written; stops where the text runs out.</summary>
+        Friend Function Format(text As String) As String
+            Dim out As New Text.StringBuilder, i = 0, esc = False
+            For Each m In EditMask
+                If i >= text.Length Then Exit For
+                Dim kind = If(esc, -1, "09LA".IndexOf(m))
+                If Not esc AndAlso m = "\"c Then esc = True : Continue For
+                esc = False
+                If kind < 0 Then out.Append(m) : Continue For
+                Do While i < text.Length AndAlso Not If(kind < 2, Char.IsDigit(text(i)), If(kind = 2, Char.IsLetter(text(i)), Char.IsLetterOrDigit(text(i))))
+                    i += 1
+                Loop
+                If i >= text.Length Then Exit For
+                out.Append(text(i)) : i += 1
+            Next
+            Return out.ToString()
+        End Function
     End Class
 
 End Namespace
