@@ -83,7 +83,7 @@ Public Class MonitoringTests
 
     <Test>
     Public Sub AcknowledgeMarksTheStoreOrderAndMovesTheTicketRight()
-        AddOrder(1, 5, 0) : AddOrder(1, 5, 0, conn:=StoreConnString)
+        AddOrder(1, 10, 0) : AddOrder(1, 10, 0, conn:=StoreConnString) : AddOrder(2, 5, 0)
         Dim o = OpenMonitoring()
         SelectRow(o.grid, 0)
         o.tspAck.PerformClick() : Pump()
@@ -92,7 +92,8 @@ Public Class MonitoringTests
         t.cmdAcknowledge.PerformClick() : Pump()
         Assert.That(Exec("SELECT Ack FROM tblorders WHERE OrderNo = 501", StoreConnString), [Is].EqualTo(True))
         Assert.That(Exec("SELECT Driver FROM tblorders WHERE AutoID = 1"), [Is].EqualTo("Sam"))
-        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"0", "1"}))
+        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"1", "1"}))
+        Assert.That({o.txtRecord.Text, o.tspAck.Enabled}, [Is].EqualTo({"2", True}))
     End Sub
 
     <Test>
@@ -109,14 +110,14 @@ Public Class MonitoringTests
 
     <Test>
     Public Sub ClosingCancelledAndStaleAcknowledgedOrdersRemovesThem()
-        AddOrder(1, 5, 0, "Cancelled") : AddOrder(2, 180, 1)
+        AddOrder(1, 10, 0, "Cancelled") : AddOrder(2, 180, 1) : AddOrder(3, 5, 0)
         Dim o = OpenMonitoring()
         SelectRow(o.grid, 0)
         o.tspClose.PerformClick() : Pump()
-        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"0", "1"}))
+        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"1", "1"}))
         SelectRow(o.gridack, 0)
         o.tspClose.PerformClick() : Pump()
-        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"0", "0"}))
+        Assert.That({o.txtCnt.Text, o.txtCntAck.Text}, [Is].EqualTo({"1", "0"}))
         Assert.That(answers.Seen, [Is].EqualTo({"FrmConfirm", "FrmConfirm"}))
         Assert.That(Exec("SELECT GROUP_CONCAT(OrdStatus ORDER BY AutoID) FROM tblorders WHERE DateClosed IS NOT NULL"), [Is].EqualTo("Cancelled,Open"))
     End Sub

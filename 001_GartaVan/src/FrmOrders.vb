@@ -154,6 +154,9 @@ Public Class FrmOrders
                 ' The "n0" format groups thousands according to the current culture, for example
                 ' 1234 becomes "1,234".
                 txtCntAck.Text = dgvack.RowCount.ToString("n0")
+                ' A reload moves both grids to their first row, this one last: the selection is read
+                ' again when the user works in the open grid (Acknowledge stayed disabled there).
+                If ActiveControl Is grid Then Dgv_GotFocus(dgv, EventArgs.Empty)
                 Timer1.Start()
             Catch ex As Exception
                 Timer1.Start()
@@ -374,17 +377,17 @@ Public Class FrmOrders
     Private Sub Dgv_GotFocus(sender As Object, e As EventArgs) Handles dgv.GotFocus
         On Error Resume Next
         ' The handler is detached and then re-attached, so the subscription count stays the same.
-        ' With exactly one row, the selection is read from row 0 here. With more rows, it is left
-        ' to FocusedRowChanged.
+        ' The selection is read from the focused row here: clicking the row that is already
+        ' focused raises no FocusedRowChanged, and the other grid's order stayed selected.
         RemoveHandler dgv.FocusedRowChanged, AddressOf Dgv_FocusedRowChanged
         ' viaopen records which grid the current selection came from. TspAck_Click and
         ' TspClose_Click depend on it.
         viaopen = True
-        If dgv.RowCount = 1 Then
-            txtRecord.Text = dgv.GetRowCellValue(0, "AutoID").ToString
-            iDeliveryID = dgv.GetRowCellValue(0, "AutoID").ToString
-            ordstatopen = dgv.GetRowCellValue(0, "OrdStatus").ToString
-            acknowledged = dgv.GetRowCellValue(0, "Ack").ToString
+        If dgv.RowCount > 0 Then
+            txtRecord.Text = dgv.GetRowCellValue(dgv.FocusedRowHandle, "AutoID").ToString
+            iDeliveryID = dgv.GetRowCellValue(dgv.FocusedRowHandle, "AutoID").ToString
+            ordstatopen = dgv.GetRowCellValue(dgv.FocusedRowHandle, "OrdStatus").ToString
+            acknowledged = dgv.GetRowCellValue(dgv.FocusedRowHandle, "Ack").ToString
             If ordstatopen = "Cancelled" Then
                 tspClose.Enabled = True
             Else
@@ -434,13 +437,13 @@ Public Class FrmOrders
         RemoveHandler dgvack.FocusedRowChanged, AddressOf DgvAck_FocusedRowChanged
         ' Rows in this grid are already acknowledged, so Acknowledge is always disabled for them.
         viaopen = False
-        If dgvack.RowCount = 1 Then
-            txtRecord.Text = dgvack.GetRowCellValue(0, "AutoID").ToString
-            iDeliveryID = dgvack.GetRowCellValue(0, "AutoID").ToString
-            ordstatack = dgvack.GetRowCellValue(0, "OrdStatus").ToString
+        If dgvack.RowCount > 0 Then
+            txtRecord.Text = dgvack.GetRowCellValue(dgvack.FocusedRowHandle, "AutoID").ToString
+            iDeliveryID = dgvack.GetRowCellValue(dgvack.FocusedRowHandle, "AutoID").ToString
+            ordstatack = dgvack.GetRowCellValue(dgvack.FocusedRowHandle, "OrdStatus").ToString
             ' The order time is kept so that the two-hour rule can be checked again when Close is
             ' clicked.
-            agedtime = dgvack.GetRowCellValue(0, "OrderDate")
+            agedtime = dgvack.GetRowCellValue(dgvack.FocusedRowHandle, "OrderDate")
             acknowledged = False
             tspAck.Enabled = False
             Dim ts As New TimeSpan

@@ -287,6 +287,12 @@ Namespace XtraGrid.Views.Grid
             End Get
         End Property
 
+        Public ReadOnly Property FocusedRowHandle As Integer
+            Get
+                Return focused
+            End Get
+        End Property
+
         Friend Overrides Sub Attach(grid As GridControl)
             If grid Is _grid Then Return
             _grid = grid
