@@ -39,9 +39,9 @@ start_db() {
     fi
     mariadbd --user=root --datadir="$dir" --port="$port" --bind-address=127.0.0.1 \
       --socket="$RUN/db$port.sock" --pid-file="$RUN/db$port.pid" --skip-log-bin >>"$RUN/db$port.log" 2>&1 &
+    # ping answers 0 once the server is up, even where the login is refused.
     for _ in $(seq 60); do
       mariadb-admin --socket="$RUN/db$port.sock" -uroot ping >/dev/null 2>&1 && break
-      mariadb-admin --protocol=tcp -h127.0.0.1 -P"$port" -uroot -p"$pass" ping >/dev/null 2>&1 && break
       sleep 1
     done
     if [ -n "$fresh" ]; then

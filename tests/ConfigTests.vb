@@ -47,12 +47,7 @@ Public Class ConfigTests
 
     <Test>
     Public Sub AudioPathSavedIsReadBackAndTestWritesSound()
-        Dim wav = IO.Path.Combine(IO.Path.GetTempPath(), "gartavan-test.wav")
-        Using w As New IO.BinaryWriter(IO.File.Create(wav))
-            w.Write("RIFF".ToCharArray()) : w.Write(36 + 8000) : w.Write("WAVEfmt ".ToCharArray()) : w.Write(16)
-            w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8))
-            w.Write("data".ToCharArray()) : w.Write(8000) : w.Write(New Byte(7999) {})
-        End Using
+        Dim wav = WriteWav("gartavan-test.wav", 8000)
         Using f As New FrmAudioCfg
             f.Show() : Pump()
             f.txtAudioPath.Text = wav

@@ -45,11 +45,7 @@ Public Class MonitoringTests
 
     <Test>
     Public Sub MonitorShowsGridsCountsAgeColoursPlaysAlertAndLogsOpenAndClose()
-        Dim wav = IO.Path.Combine(IO.Path.GetTempPath(), "gartavan-alert.wav")
-        Using w As New IO.BinaryWriter(IO.File.Create(wav))
-            w.Write("RIFF".ToCharArray()) : w.Write(12036) : w.Write("WAVEfmt ".ToCharArray()) : w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1))
-            w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8)) : w.Write("data".ToCharArray()) : w.Write(12000) : w.Write(New Byte(11999) {})
-        End Using
+        Dim wav = WriteWav("gartavan-alert.wav", 12000)
         Exec("UPDATE tblcr SET Audio = '" & wav & "'")
         AddOrder(1, 5, 0) : AddOrder(2, 40, 0, "Cancelled")
         AddOrder(3, 5, 1) : AddOrder(4, 17, 1) : AddOrder(5, 25, 1) : AddOrder(6, 180, 1) : AddOrder(7, 5, 1, "Cancelled")

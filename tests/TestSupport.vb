@@ -43,6 +43,17 @@ Public Module TestDb
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
+    ''' <summary>A silent 8 kHz mono 8-bit .wav of that many samples in the temp folder; returns its path.</summary>
+    Public Function WriteWav(name As String, samples As Integer) As String
+        Dim wav = IO.Path.Combine(IO.Path.GetTempPath(), name)
+        Using w As New IO.BinaryWriter(IO.File.Create(wav))
+            w.Write("RIFF".ToCharArray()) : w.Write(36 + samples) : w.Write("WAVEfmt ".ToCharArray()) : w.Write(16)
+            w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8))
+            w.Write("data".ToCharArray()) : w.Write(samples) : w.Write(New Byte(samples - 1) {})
+        End Using
+        Return wav
+    End Function
+
     ''' <summary>Lets shown forms run their pending events.</summary>
     Public Sub Pump(Optional times As Integer = 20)
         For i = 1 To times

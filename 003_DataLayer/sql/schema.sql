@@ -33,7 +33,7 @@ CREATE TABLE tblevents (
   Acknowledged DATETIME NULL, AcknowledgedBy VARCHAR(50)
 );
 
--- users (PWR holds the access card number), their departments and notes (issue 8)
+-- users (PWR holds the access card number), their departments and notes
 CREATE TABLE tblusers (
   AutoID INT AUTO_INCREMENT PRIMARY KEY,
   Username VARCHAR(15), PWR DOUBLE NULL, SecurityCode INT NOT NULL DEFAULT 0, Discount DECIMAL(10,2),
@@ -56,7 +56,7 @@ CREATE TABLE tblnotes (
   Tag VARCHAR(30), Type VARCHAR(2), RefID INT, Notes LONGTEXT, DteR DATETIME
 );
 
--- the dataset version shown on the analytics window (issue 3)
+-- the dataset version shown on the analytics window
 CREATE TABLE tblversion (Rel VARCHAR(20) NOT NULL);
 INSERT INTO tblversion (Rel) VALUES ('1.0.0');
 
@@ -89,14 +89,14 @@ BEGIN
   VALUES (NOW(), iEventType, iModule, iEvent, iDeliveryNo, iMachine);
 END //
 
--- issue 5: the event log, newest first
+-- the event log, newest first
 CREATE PROCEDURE usp_SelectEvents()
 BEGIN
   SELECT AutoID, TransDate, EventType, Module, Event, DeliveryNo, Machine, Acknowledged, AcknowledgedBy FROM tblevents
   ORDER BY TransDate DESC, AutoID DESC;
 END //
 
--- issue 9: error lists are events of type Error from the Online or SP module; partial is the
+-- error lists are events of type Error from the Online or SP module; partial is the
 -- latest 100.
 CREATE PROCEDURE usp_SelectEventsOnlineErrors()
 BEGIN
@@ -143,8 +143,8 @@ BEGIN
   DELETE FROM tblevents;
 END //
 
--- ---------------------------------------------------------------- order procedures (issues 3, 4, 5, 9)
--- issue 5: the grid views, newest first: 1 open (not closed, not cancelled), 2 cancelled, 3 closed
+-- ---------------------------------------------------------------- order procedures
+-- the grid views, newest first: 1 open (not closed, not cancelled), 2 cancelled, 3 closed
 -- (not cancelled), 4 flagged
 CREATE PROCEDURE usp_SelectOrders(iMethod INT)
 BEGIN
@@ -156,7 +156,6 @@ BEGIN
   ORDER BY OrderDate DESC, AutoID DESC;
 END //
 
--- issue 9
 CREATE PROCEDURE usp_SelectOrdersByPhoneNumber(pn VARCHAR(20))
 BEGIN
   SELECT * FROM tblorders WHERE Phone = pn ORDER BY OrderDate DESC;
@@ -198,7 +197,7 @@ BEGIN
   UPDATE tblorders SET OrdStatus = 'Cancelled', Ack = 1, DateAcknowledged = NOW(), LastEdited = NOW() WHERE OrderNo = iOrderNo;
 END //
 
--- issue 4: the monitoring grids (open: not acknowledged; acknowledged: ReadyFor is the order time
+-- the monitoring grids (open: not acknowledged; acknowledged: ReadyFor is the order time
 -- plus the store's extra prep minutes ExMin), one ticket, the ticket update, closing, the store's
 -- acknowledgement.
 CREATE PROCEDURE usp_SelectOrdersForGridView()
@@ -240,7 +239,7 @@ BEGIN
   UPDATE tblorders SET Ack = 1, DateAcknowledged = NOW(), LastEdited = NOW() WHERE OrderNo = iOrderNo;
 END //
 
--- ---------------------------------------------------------------- analytics procedures (issue 3)
+-- ---------------------------------------------------------------- analytics procedures
 -- Windows are counted on OrderDate; "Mo"/"Month" is the calendar month of NOW(). Money is Amount,
 -- open is not closed (no DateClosed). Busy lists give name then Cnt, busiest first.
 CREATE PROCEDURE usp_LaunchVersion()
@@ -397,7 +396,7 @@ BEGIN
   GROUP BY Conditions ORDER BY Cnt DESC, Conditions;
 END //
 
--- ---------------------------------------------------------------- user procedures (issue 8)
+-- ---------------------------------------------------------------- user procedures
 CREATE PROCEDURE usp_InsertUser(Username VARCHAR(15), AccessCardNo DOUBLE, SecurityCode INT, Discount DECIMAL(10,2),
   SuppressInLists INT, HourlyPay DECIMAL(10,2), FullName VARCHAR(30), Commission DECIMAL(10,2), accountStatus VARCHAR(10),
   manage TINYINT(1), minint INT, clockIn VARCHAR(300), clockOut VARCHAR(300), vacPercent DECIMAL(10,2), vacPay DECIMAL(10,2),

@@ -149,7 +149,6 @@ Namespace XtraBars.Ribbon
         Public ReadOnly Property Groups As New List(Of RibbonPageGroup)
         Public Property Name As String
         Public Property Text As String
-        Public Property Visible As Boolean = True
     End Class
 
     Public Class RibbonPageGroup
@@ -161,7 +160,7 @@ Namespace XtraBars.Ribbon
         Public Property Text As String
     End Class
 
-    ''' <summary>Docked at the top of its form: a tab for each visible page, and in it a button for each
+    ''' <summary>Docked at the top of its form: a tab for each page, and in it a button for each
     ''' item linked to the page's groups. A button click raises the item's ItemClick.</summary>
     Public Class RibbonControl
         Inherits Control
@@ -188,7 +187,7 @@ Namespace XtraBars.Ribbon
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             tabs.TabPages.Clear()
-            For Each page In Pages.Where(Function(p) p.Visible)
+            For Each page In Pages
                 Dim tab As New TabPage(page.Text)
                 Dim strip As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False}
                 For Each group In page.Groups
