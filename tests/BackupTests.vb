@@ -12,9 +12,9 @@ Public Class BackupTests
     End Sub
 
     Private Function Counts(db As String) As String
-        Dim tables = Exec("SELECT GROUP_CONCAT(TABLE_NAME ORDER BY TABLE_NAME) FROM information_schema.TABLES WHERE TABLE_SCHEMA='" & db & "'").ToString().Split(","c)
+        Dim tables = Exec("SELECT GROUP_CONCAT(TABLE_NAME ORDER BY TABLE_NAME) FROM information_schema.TABLES WHERE TABLE_SCHEMA = @p0", values:={db}).ToString().Split(","c)
         Return String.Join(",", tables.Select(Function(t) t & "=" & Exec("SELECT COUNT(*) FROM `" & db & "`.`" & t & "`").ToString())) &
-            ";" & Exec("SELECT COUNT(*) FROM information_schema.ROUTINES WHERE ROUTINE_SCHEMA='" & db & "'").ToString()
+            ";" & Exec("SELECT COUNT(*) FROM information_schema.ROUTINES WHERE ROUTINE_SCHEMA = @p0", values:={db}).ToString()
     End Function
 
     <Test>

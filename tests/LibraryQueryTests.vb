@@ -20,8 +20,9 @@ Public Class LibraryQueryTests
         Return Col(New ClsEvent(ConnString).GetDataSetPartial(), "AutoID").Select(Function(s) CInt(s)).ToList()
     End Function
 
-    Private Shared Function AddOrder(orderNo As Integer, custNo As Integer, phone As String, orderDate As String, Optional closed As String = "NULL") As Integer
-        Return CInt(Exec(String.Format("INSERT INTO tblorders (OrderNo, CustNo, Phone, OrderDate, DateClosed) VALUES ({0}, {1}, '{2}', {3}, {4}); SELECT LAST_INSERT_ID();", orderNo, custNo, phone, orderDate, closed)))
+    Private Shared Function AddOrder(orderNo As Integer, custNo As Integer, phone As String, orderDate As Date, Optional closed As Object = Nothing) As Integer
+        Return CInt(Exec("INSERT INTO tblorders (OrderNo, CustNo, Phone, OrderDate, DateClosed) VALUES (@p0, @p1, @p2, @p3, @p4); SELECT LAST_INSERT_ID();",
+                         values:={orderNo, custNo, phone, orderDate, If(closed, DBNull.Value)}))
     End Function
 
     <Test>
@@ -62,9 +63,9 @@ Public Class LibraryQueryTests
 
     <Test>
     Public Sub OrderQueriesByPhoneDateCustomerClosedAndOpen()
-        Dim a = AddOrder(101, 7, "4165550101", "'2024-03-05 10:00'")
-        Dim b = AddOrder(102, 7, "4165550102", "'2024-03-05 23:30'", "NOW() - INTERVAL 2 HOUR")
-        AddOrder(103, 8, "4165550101", "'2024-03-06 00:10'", "NOW() - INTERVAL 2 DAY")
+        Dim a = AddOrder(101, 7, "4165550101", #3/5/2024 10:00#)
+        Dim b = AddOrder(102, 7, "4165550102", #3/5/2024 23:30#, Now.AddHours(-2))
+        AddOrder(103, 8, "4165550101", #3/6/2024 00:10#, Now.AddDays(-2))
         Assert.That(Col(New ClsOrders(ConnString).GetOrdersByPhoneNumber("4165550101"), "OrderNo"), [Is].EquivalentTo({"101", "103"}))
         Assert.That(Col(New ClsOrders(ConnString).GetOrdersByDate("2024-03-05"), "AutoID"), [Is].EqualTo({a.ToString, b.ToString}))
         Assert.That(Col(New ClsOrders(ConnString).GetOrderByCustomer(7), "OrderNo"), [Is].EquivalentTo({"101", "102"}))
@@ -74,17 +75,17 @@ Public Class LibraryQueryTests
 
     <Test>
     Public Sub OrderStatusAndDateReceivedUpdates()
-        Dim a = AddOrder(201, 1, "", "NOW()")
+        Dim a = AddOrder(201, 1, "", Now)
         Dim orders As New ClsOrders(ConnString)
         orders.UpdateOrderStatus(a, "Delivered")
         orders.UpdateOrderDateReceived(a)
-        Assert.That(Exec("SELECT CONCAT(OrdStatus, DateReceived IS NOT NULL) FROM tblorders WHERE AutoID = " & a), [Is].EqualTo("Delivered1"))
+        Assert.That(Exec("SELECT CONCAT(OrdStatus, DateReceived IS NOT NULL) FROM tblorders WHERE AutoID = @p0", values:={a}), [Is].EqualTo("Delivered1"))
     End Sub
 
     <Test>
     Public Sub ThirdPartyCancelMarksTheOrderByNumber()
-        AddOrder(301, 1, "", "NOW()")
-        AddOrder(302, 1, "", "NOW()")
+        AddOrder(301, 1, "", Now)
+        AddOrder(302, 1, "", Now)
         Call New ClsOrders(ConnString).UpdateOrderDNSCancel3P(301)
         Assert.That(Exec("SELECT GROUP_CONCAT(OrderNo, OrdStatus, Ack ORDER BY OrderNo) FROM tblorders"), [Is].EqualTo("301Cancelled1,302Open0"))
     End Sub

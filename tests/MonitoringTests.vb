@@ -19,9 +19,9 @@ Public Class MonitoringTests
 
     ''' <summary>An order placed minutesAgo minutes ago (OrderNo id + 500), its store the 3307 server.</summary>
     Private Sub AddOrder(id As Integer, minutesAgo As Integer, ack As Integer, Optional status As String = "Open", Optional conn As String = Nothing)
-        Exec(String.Format("INSERT INTO tblorders (AutoID, OrderNo, OrderType, OrderDate, FriendlyName, A1, City, Ack, OrdStatus, IP, DBPort, DB) " &
-            "VALUES ({0}, {0} + 500, 'Delivery', NOW() - INTERVAL {1} MINUTE, 'Pizza Nova', '1 King St', 'Toronto', {2}, '{3}', '127.0.0.1', 3307, '{4}')",
-            id, minutesAgo, ack, status, DbName), conn)
+        Exec("INSERT INTO tblorders (AutoID, OrderNo, OrderType, OrderDate, FriendlyName, A1, City, Ack, OrdStatus, IP, DBPort, DB) " &
+            "VALUES (@p0, @p0 + 500, 'Delivery', NOW() - INTERVAL @p1 MINUTE, 'Pizza Nova', '1 King St', 'Toronto', @p2, @p3, '127.0.0.1', 3307, @p4)",
+            conn, {id, minutesAgo, ack, status, DbName})
     End Sub
 
     ''' <summary>Opens the monitor from the main window's ribbon; FrmConfirm and FrmCloseMonitoring get Yes.</summary>
@@ -43,10 +43,19 @@ Public Class MonitoringTests
         t.CurrentCell = t(0, row)
     End Sub
 
+    ''' <summary>Clicks a row of a grid through the X server, as a mouse does (xdotool).</summary>
+    Private Sub ClickRow(grid As DevExpress.XtraGrid.GridControl, row As Integer)
+        Dim t = AllControls(grid).OfType(Of DataGridView).Single()
+        Dim r = t.GetCellDisplayRectangle(0, row, False)
+        Dim p = t.PointToScreen(New Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+        Process.Start("xdotool", String.Format("mousemove {0} {1} click 1", p.X, p.Y)).WaitForExit()
+        Pump(50)
+    End Sub
+
     <Test>
     Public Sub MonitorShowsGridsCountsAgeColoursPlaysAlertAndLogsOpenAndClose()
         Dim wav = WriteWav("gartavan-alert.wav", 12000)
-        Exec("UPDATE tblcr SET Audio = '" & wav & "'")
+        Exec("UPDATE tblcr SET Audio = @p0", values:={wav})
         AddOrder(1, 5, 0) : AddOrder(2, 40, 0, "Cancelled")
         AddOrder(3, 5, 1) : AddOrder(4, 17, 1) : AddOrder(5, 25, 1) : AddOrder(6, 180, 1) : AddOrder(7, 5, 1, "Cancelled")
         AddOrder(8, 5, 1) : Exec("UPDATE tblorders SET DateClosed = NOW() WHERE AutoID = 8")
@@ -128,5 +137,18 @@ Public Class MonitoringTests
         Assert.That({o.txtRecord.Text, o.tspClose.Enabled, o.tspAck.Enabled}, [Is].EqualTo({"2", False, False}))
         SelectRow(o.gridack, 0)
         Assert.That({o.txtRecord.Text, o.tspClose.Enabled, o.tspAck.Enabled}, [Is].EqualTo({"1", True, False}))
+    End Sub
+
+    <Test>
+    Public Sub ClickAfterATicketDialogSelectsTheClickedGridsFocusedRow()
+        AddOrder(1, 10, 0, "Cancelled") : AddOrder(2, 180, 1)
+        Dim o = OpenMonitoring()
+        ClickRow(o.gridack, 0)
+        o.tspUpdate.PerformClick() : Pump()
+        Application.OpenForms.OfType(Of FrmOrdAck).Single().tspExit.PerformClick() : Pump()
+        ClickRow(o.grid, 0)
+        Assert.That({o.txtRecord.Text, o.tspAck.Enabled}, [Is].EqualTo({"1", True}))
+        o.tspClose.PerformClick() : Pump()
+        Assert.That(Exec("SELECT GROUP_CONCAT(AutoID) FROM tblorders WHERE DateClosed IS NOT NULL"), [Is].EqualTo("1"))
     End Sub
 End Class

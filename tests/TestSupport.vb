@@ -19,10 +19,15 @@ Public Module TestDb
         GartaVan.ModGlobals.InitializeDataAccess(ConnString)
     End Sub
 
-    Public Function Exec(sql As String, Optional conn As String = Nothing) As Object
+    ''' <summary>Runs sql, its values bound to @p0, @p1, ...; returns the first cell.</summary>
+    Public Function Exec(sql As String, Optional conn As String = Nothing, Optional values As Object() = Nothing) As Object
         Using c As New MySqlConnection(If(conn, ConnString))
             c.Open()
-            Return New MySqlCommand(sql, c).ExecuteScalar()
+            Dim cmd As New MySqlCommand(sql, c)
+            For i = 0 To If(values?.Length, 0) - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
         End Using
     End Function
 

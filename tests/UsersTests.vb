@@ -80,6 +80,6 @@ Public Class UsersTests
     Public Sub NoteIsStoredForTheUser()
         Dim id = AddUser("u8note", 0, "x", 1, "Active")
         Call New ClsUsers(TestDb.ConnString, "u8tag", "Works Sundays").InsertNote(id)
-        Assert.AreEqual("Works Sundays", TestDb.Exec("SELECT Notes FROM tblnotes WHERE Type = 'U' AND Tag = 'u8tag' AND RefID = " & id))
+        Assert.AreEqual("Works Sundays", TestDb.Exec("SELECT Notes FROM tblnotes WHERE Type = 'U' AND Tag = 'u8tag' AND RefID = @p0", values:={id}))
     End Sub
 End Class
