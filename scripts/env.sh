@@ -14,7 +14,7 @@ install_missing() {
   command -v mono >/dev/null || need+=(mono-complete)
   command -v mariadbd >/dev/null || need+=(mariadb-server)
   command -v Xvfb >/dev/null || need+=(xvfb)
-  command -v twm >/dev/null || need+=(twm)
+  command -v openbox >/dev/null || need+=(openbox)
   command -v xdotool >/dev/null || need+=(xdotool)
   command -v mariadb-dump >/dev/null || need+=(mariadb-client)
   [ -x /usr/bin/python3 ] || need+=(python3)
@@ -76,8 +76,9 @@ start_display() {
   if [ -z "$DISPLAY" ]; then
     export DISPLAY=:99
     pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1920x1080x24 >/dev/null 2>&1 & sleep 2; }
-    # A window manager, as on a desktop: without one, Mono raises no GotFocus in the main window
-    # once another top-level window has been shown and closed (FrmOrders reads its selection there).
-    pgrep -x twm >/dev/null || { twm >/dev/null 2>&1 & sleep 1; }
+    # A window manager that keeps _NET_ACTIVE_WINDOW, as on a desktop: without one, Mono leaves the
+    # main window with no focused control once a ticket has closed, so a click raises no GotFocus
+    # (FrmOrders reads its selection there).
+    pgrep -x openbox >/dev/null || { openbox >/dev/null 2>&1 & sleep 1; }
   fi
 }
