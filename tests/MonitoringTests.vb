@@ -43,18 +43,13 @@ Public Class MonitoringTests
         t.CurrentCell = t(0, row)
     End Sub
 
-    ''' <summary>Clicks a control through the X server, as a mouse does (xdotool): at a point of it, by default its middle.</summary>
-    Private Sub ClickAt(c As Control, Optional at As Rectangle = Nothing)
-        If at.IsEmpty Then at = c.ClientRectangle
-        Dim p = c.PointToScreen(New Point(at.X + at.Width \ 2, at.Y + at.Height \ 2))
-        Process.Start("xdotool", String.Format("mousemove {0} {1} click 1", p.X, p.Y)).WaitForExit()
-        Pump(50)
-    End Sub
-
-    ''' <summary>Clicks a row of a grid through the X server.</summary>
+    ''' <summary>Clicks a row of a grid through the X server, as a mouse does (xdotool).</summary>
     Private Sub ClickRow(grid As DevExpress.XtraGrid.GridControl, row As Integer)
         Dim t = AllControls(grid).OfType(Of DataGridView).Single()
-        ClickAt(t, t.GetCellDisplayRectangle(0, row, False))
+        Dim r = t.GetCellDisplayRectangle(0, row, False)
+        Dim p = t.PointToScreen(New Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+        Process.Start("xdotool", String.Format("mousemove {0} {1} click 1", p.X, p.Y)).WaitForExit()
+        Pump(50)
     End Sub
 
     <Test>
