@@ -30,6 +30,9 @@ Public Class BackupTests
             Assert.That(answers.Seen, [Is].Empty)
             Assert.That(f.progresslbl.Text, [Is].EqualTo("Backup Successful"))
             Assert.That(f.txtLSB.Text, [Is].EqualTo(GartaVan.My.MySettings.Default.LastBackup.ToString("dd-MMM-yyyy hh:mm tt")))
+            f.tspReset.PerformClick()
+            f.cmdStartBackup.PerformClick()
+            Assert.That(f.cmdBrowseBackup.Enabled, "Reset lets another folder be chosen")
         End Using
         Dim file = IO.Path.Combine(dir, DateString & "_shop.sql")
         Assert.That(Exec("SELECT COUNT(*) FROM tblevents WHERE Event='Manual Data Backup Performed'"), [Is].EqualTo(1))

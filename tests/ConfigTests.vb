@@ -55,9 +55,11 @@ Public Class ConfigTests
         End Using
         Dim sound = New IO.FileInfo(Environment.GetEnvironmentVariable("GARTAVAN_SOUND"))
         Dim before = If(sound.Exists, sound.Length, 0)
-        Using f As New FrmAudioCfg
+        Using answers As New DialogAnswerer, f As New FrmAudioCfg
             f.Show() : Pump()
             Assert.That(f.txtAudioPath.Text, [Is].EqualTo(wav))
+            f.cmdBrowse.PerformClick()
+            Assert.That({answers.Seen.Count, f.txtAudioPath.Text}, [Is].EqualTo({1, wav}), "Cancel keeps the path")
             f.cmdTest.PerformClick()
             Pump(200)
         End Using

@@ -54,6 +54,8 @@ Public Class GridViewTests
         Assert.That(Application.OpenForms.OfType(Of FrmOrdAck).Single().txtAutoID.Text, [Is].EqualTo("2"))
         FilterMenu(o.grid, "Assigned to Driver", 0, 1)
         Assert.That({o.txtCnt.Text, o.txtRecord.Text}, [Is].EqualTo({"2", "1"}))
+        ClickRibbon(main, "Closed Orders") : ClickRibbon(main, "Closed Orders")
+        Assert.That(main.MdiChildren.Count(Function(f) f.Text.EndsWith("Closed Deliveries")), [Is].EqualTo(1), "the open grid does not hide the closed one")
     End Sub
 
     <Test>

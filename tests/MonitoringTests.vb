@@ -87,6 +87,15 @@ Public Class MonitoringTests
     End Sub
 
     <Test>
+    Public Sub FailedReloadWithNoOpenOrdersLeavesTheAlertOff()
+        AddOrder(1, 5, 1)
+        Dim o = OpenMonitoring()
+        GartaVan.ModGlobals.myConnString = ConnString.Replace("3306", "3399")
+        o.LoadOpenOrders()
+        Assert.That(o.Timer2.Enabled, [Is].False)
+    End Sub
+
+    <Test>
     Public Sub AcknowledgeMarksTheStoreOrderAndMovesTheTicketRight()
         AddOrder(1, 10, 0) : AddOrder(1, 10, 0, conn:=StoreConnString) : AddOrder(2, 5, 0)
         Dim o = OpenMonitoring()

@@ -60,10 +60,9 @@ Public Class FrmAudioCfg
     End Sub
 
     Private Sub CmdBrowse_Click(sender As Object, e As EventArgs) Handles cmdBrowse.Click
-        ' Dialog errors are ignored; the text box takes whatever FileName holds afterwards.
+        ' Dialog errors are ignored; the text box takes the chosen file only when Open is pressed.
         On Error Resume Next
-        OpenFileDialog1.ShowDialog()
-        txtAudioPath.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then txtAudioPath.Text = OpenFileDialog1.FileName
     End Sub
 
     Private Sub CmdTest_Click(sender As Object, e As EventArgs) Handles cmdTest.Click

@@ -2,9 +2,9 @@ Public Class FrmFileMdiDBK
 
     Public res As Boolean = False
     Private brfail As Boolean = False
-    Private disallowedExtensions As String() = New String() {".bmp, .gif", ".jpg", ".jpeg", ".png", ".tif, .tiff",
-                                                             ".BMP, .GIF", ".JPG", ".JPEG", ".PNG", ".TIF, .TIFF",
-                                                             ".Bmp, .Gif", ".Jpg", ".Jpeg", ".Png", ".Tif, .Tiff",
+    Private disallowedExtensions As String() = New String() {".bmp", ".gif", ".jpg", ".jpeg", ".png", ".tif", ".tiff",
+                                                             ".BMP", ".GIF", ".JPG", ".JPEG", ".PNG", ".TIF", ".TIFF",
+                                                             ".Bmp", ".Gif", ".Jpg", ".Jpeg", ".Png", ".Tif", ".Tiff",
                                                              ".EXE", ".Exe", ".exe", ".BAT", ".Bat", ".bat", ".DLL", ".Dll", ".dll", ".DAT", ".Dat", ".dat"}
 
     Private Sub FrmMdiDBK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -60,6 +60,7 @@ Public Class FrmFileMdiDBK
                 Else
                     PanelBackupStep1.Visible = True
                     cmdStartBackup.Enabled = True
+                    cmdBrowseBackup.Enabled = True
                 End If
                 Cursor = Cursors.Default
 
@@ -239,8 +240,9 @@ Public Class FrmFileMdiDBK
             curDate = DateString
             ' Names the file as folder, backslash, the current date in MM-dd-yyyy form,
             ' underscore, then the typed name. For example, "D:\Bk" and "shop.bak" give
-            ' "D:\Bk\MM-dd-yyyy_shop.bak".
-            da.BackUP(txtBPath.Text & "\" & curDate & "_" & txtBFilename.Text)
+            ' "D:\Bk\MM-dd-yyyy_shop.bak". This runs off the UI thread, so it reads the folder and
+            ' name that RunBackup saved from the boxes rather than the boxes themselves.
+            da.BackUP(settings.BackupPath & "\" & curDate & "_" & settings.Filename)
         Catch ex As Exception
             ' Any exception only sets the flag, so the completed handler must check brfail rather
             ' than e.Error.

@@ -273,6 +273,8 @@ Partial Public Class FrmMain
                 window1.lblDatabase.Text = "Check Network Connection"
                 window1.lblServer.Text = "Check Connection to the ElroNixSQL server"
                 window1.PanelVerify.Visible = True
+                window1.MdiParent = Me
+                window1.Show()
             End Try
         Catch ex2 As Exception
             Me.Cursor = Cursors.Default
@@ -332,9 +334,9 @@ Partial Public Class FrmMain
         Try
             Dim chkActive As System.Windows.Forms.Form
             ' All four delivery grids share the Name "FrmOrderGridView" and are told apart only by
-            ' their caption. The lookup returns the first such child. When its caption differs, a
-            ' new grid is opened.
-            chkActive = CheckOpenStatus("FrmOrderGridView")
+            ' their caption, so the lookup asks for both: a grid of another kind opened earlier
+            ' does not hide this one.
+            chkActive = MdiChildren.FirstOrDefault(Function(f) f.Name = "FrmOrderGridView" And f.Text = "Delivery Monitoring: Grid View - Open Deliveries")
             If chkActive IsNot Nothing Then
                 ' This comparison must use exactly the caption set below, or the existing grid is
                 ' never reused.
@@ -372,7 +374,7 @@ Partial Public Class FrmMain
     Private Sub BBIDashCancel_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIDashCancel.ItemClick
         Try
             Dim chkActive As System.Windows.Forms.Form
-            chkActive = CheckOpenStatus("FrmOrderGridView")
+            chkActive = MdiChildren.FirstOrDefault(Function(f) f.Name = "FrmOrderGridView" And f.Text = "Delivery Monitoring: Grid View - Cancelled Deliveries")
             If chkActive IsNot Nothing Then
                 If chkActive.Text = "Delivery Monitoring: Grid View - Cancelled Deliveries" Then
                     chkActive.Select()
@@ -407,7 +409,7 @@ Partial Public Class FrmMain
     Private Sub BBIDashClosed_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIDashClosed.ItemClick
         Try
             Dim chkActive As System.Windows.Forms.Form
-            chkActive = CheckOpenStatus("FrmOrderGridView")
+            chkActive = MdiChildren.FirstOrDefault(Function(f) f.Name = "FrmOrderGridView" And f.Text = "Delivery Monitoring: Grid View - Closed Deliveries")
             If chkActive IsNot Nothing Then
                 If chkActive.Text = "Delivery Monitoring: Grid View - Closed Deliveries" Then
                     chkActive.Select()
@@ -441,7 +443,7 @@ Partial Public Class FrmMain
     Private Sub BBIDashFlag_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BBIDashFlag.ItemClick
         Try
             Dim chkActive As System.Windows.Forms.Form
-            chkActive = CheckOpenStatus("FrmOrderGridView")
+            chkActive = MdiChildren.FirstOrDefault(Function(f) f.Name = "FrmOrderGridView" And f.Text = "Delivery Monitoring: Grid View - Flagged Deliveries")
             If chkActive IsNot Nothing Then
                 If chkActive.Text = "Delivery Monitoring: Grid View - Flagged Deliveries" Then
                     chkActive.Select()

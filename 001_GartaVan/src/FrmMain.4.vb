@@ -48,9 +48,10 @@ Partial Public Class FrmMain
                     Cursor = Cursors.Default
 
                 Catch ex As Exception
-                    ' Failures while opening the orders window end here: the cursor is restored
-                    ' and no prompt is shown.
+                    ' Failures while opening the orders window restore the cursor and are passed
+                    ' on to the "Unable To Load Orders" prompt.
                     Cursor = Cursors.Default
+                    Throw
                 End Try
 
             Catch ex As Exception
@@ -224,24 +225,27 @@ Partial Public Class FrmMain
 
     Private Sub BarButtonItemSettings_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItemSettings.ItemClick
 
-        ' Any failing statement below is skipped and the next one runs, so an error here never
-        ' reaches the user and can leave the window unopened.
-        On Error Resume Next
+        Try
 
-        ' Settings opens without a database check and without the wait cursor.
-        Dim tmpfrm As Form = CheckOpenStatus("FrmSettings")
+            ' Settings opens without a database check and without the wait cursor.
+            Dim tmpfrm As Form = CheckOpenStatus("FrmSettings")
 
-        If tmpfrm IsNot Nothing Then
-            tmpfrm.Select()
-            tmpfrm.BringToFront()
-        Else
-            Dim frmChild As New FrmSettings
-            frmChild.MdiParent = Me
-            frmChild.Name = "FrmSettings"
-            frmChild.Show()
-        End If
+            If tmpfrm IsNot Nothing Then
+                tmpfrm.Select()
+                tmpfrm.BringToFront()
+            Else
+                Dim frmChild As New FrmSettings
+                frmChild.MdiParent = Me
+                frmChild.Name = "FrmSettings"
+                frmChild.Show()
+            End If
 
-        Cursor = Cursors.Default
+            Cursor = Cursors.Default
+
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            ShowTouchPrompt("Unable To Load Settings" & Environment.NewLine & Environment.NewLine & "Technical Description: " & ex.Message, "ElroNix", True, "OK", "", False, 0, True)
+        End Try
 
 
     End Sub

@@ -156,9 +156,11 @@ Public Class FrmOrdAck
                 Cursor = Cursors.WaitCursor
                 Dim order As New ClsOrders(ModGlobals.myConnString)
                 ' This targets the store's own database, using the IP, port and DB from the Meta
-                ' tab. Convert Zero Datetime=True turns zero dates into DateTime.MinValue instead
-                ' of throwing.
-                Dim connString As String = "Server=" + txtIP.Text + ";Port=" + txtPort.Text + ";Uid=root;Pwd=<password>;Database=" + txtDB.Text + ";Convert Zero Datetime=True"
+                ' tab, each kept to its own key by the builder, and the store account from the
+                ' settings. Convert Zero Datetime=True turns zero dates into DateTime.MinValue
+                ' instead of throwing.
+                Dim connString As String = (New MySqlConnectionStringBuilder With {.Server = txtIP.Text, .Port = CUInt(txtPort.Text), .UserID = settings.StoreUser,
+                    .Password = settings.StorePassword, .Database = txtDB.Text, .ConvertZeroDateTime = True}).ConnectionString
                 Dim storeorder As New ClsOrders(connString)
                 ' The store is updated first. If this line or CInt on the order number throws, the
                 ' local update is skipped and the form stays open.

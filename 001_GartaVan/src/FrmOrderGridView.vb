@@ -154,11 +154,11 @@ Public Class FrmOrderGridView
 
     Private Sub Dgv_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles dgv.FocusedRowChanged
         Try
-            ' When the focused handle has no data row, the lookup throws and the previous ticket
-            ' number stays shown.
+            ' When the focused handle has no data row, the lookup throws and the ticket is
+            ' cleared, so a double-click then opens nothing.
             txtRecord.Text = dgv.GetDataRow(e.FocusedRowHandle)("AutoID").ToString
         Catch ex As Exception
-            'Do nothing error
+            txtRecord.Text = ""
         End Try
     End Sub
 

@@ -92,8 +92,9 @@ Public Class FrmOrders
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Timer1.Start()
-            VerifyAudio()
+            ' VerifyAudio comes last, so the alert timer runs only while open rows remain.
             Timer2.Start()
+            VerifyAudio()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -48,6 +48,8 @@ Public Class FrmTS
                     & vbNewLine & vbNewLine & ourCR.crNameEdit _
                     & vbNewLine & ourCR.crCity & Chr(13) & Chr(10) & "Module: " & ourCR.crModule & "Store ID: " & ourCR.crStoreID & vbNewLine & "Last OCheck: " & ourCR.crLastOCheck
             SmtpServer.Send(mail)
+            mail.Dispose()
+            SmtpServer.Dispose()
 
             Dim ourEvent As New ClsEvent(myConnString)
             ' The event is logged only after Send returns. A failed send skips the log.
@@ -137,8 +139,7 @@ Public Class FrmTS
 
     Private Sub CmdBrowseDownload_Click(sender As Object, e As EventArgs) Handles cmdBrowseDownload.Click
         Try
-            FolderBrowserDialog1.ShowDialog()
-            txtDownPath.Text = FolderBrowserDialog1.SelectedPath
+            If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then txtDownPath.Text = FolderBrowserDialog1.SelectedPath
         Catch ex As Exception
             Call ShowTouchPrompt("ElroNix has Encountered a Problem" & Environment.NewLine & Environment.NewLine & "Technical Description: " & ex.Message, "ElroNix", True, "OK", "", False, 0, True)
         End Try

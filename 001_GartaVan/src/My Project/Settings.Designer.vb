@@ -81,6 +81,22 @@ Namespace My
                 Me("LastBackup") = value
             End Set
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("root")> _
+        Public ReadOnly Property StoreUser() As String
+            Get
+                Return CType(Me("StoreUser"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("<password>")> _
+        Public ReadOnly Property StorePassword() As String
+            Get
+                Return CType(Me("StorePassword"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
