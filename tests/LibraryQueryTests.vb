@@ -36,6 +36,15 @@ Public Class LibraryQueryTests
     End Sub
 
     <Test>
+    Public Sub OneEventInstanceAnswersEachQueryAfterAnother()
+        Dim ev As New ClsEvent(ConnString)
+        Assert.That(ev.GetEventsByModule("SP").Tables(0).Rows.Count, [Is].EqualTo(1))
+        Assert.That(ev.GetDataSet().Tables(0).Rows.Count, [Is].EqualTo(5))
+        Assert.That(ev.GetDistinctModulesByEventType("Error").Tables(0).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString), [Is].EqualTo({"Online", "SP"}))
+        Assert.That(ev.GetDataSetPartial().Tables(0).Rows.Count, [Is].EqualTo(5))
+    End Sub
+
+    <Test>
     Public Sub UpdateAcknowledgedMarksListedEventsOnly()
         Dim ids = EventIDs()
         Call New ClsEvent(ConnString).UpdateAcknowledged(ids(0) & "," & ids(2), "Dispatcher")
@@ -71,6 +80,10 @@ Public Class LibraryQueryTests
         Assert.That(Col(New ClsOrders(ConnString).GetOrderByCustomer(7), "OrderNo"), [Is].EquivalentTo({"101", "102"}))
         Assert.That(Col(New ClsOrders(ConnString).GetClosed24(), "OrderNo"), [Is].EqualTo({"102"}))
         Assert.That(Col(New ClsOrders(ConnString).GetSalesOrdersOpen(), "OrderNo"), [Is].EqualTo({"101"}))
+        Dim one As New ClsOrders(ConnString)
+        one.GetOrdersByPhoneNumber("4165550101")
+        Assert.That(Col(one.GetOrdersByPhoneNumber("4165550102"), "OrderNo"), [Is].EqualTo({"102"}))
+        Assert.That(Col(one.GetSalesOrdersOpen(), "OrderNo"), [Is].EqualTo({"101"}))
     End Sub
 
     <Test>

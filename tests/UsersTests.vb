@@ -12,7 +12,7 @@ Public Class UsersTests
 
     <SetUp>
     Public Sub RemoveOldUsers()
-        TestDb.Exec("DELETE FROM tblusers WHERE Username LIKE 'u8%'")
+        TestDb.Exec("DELETE FROM tblusers WHERE Username LIKE 'u8%' OR Username = 'admin'")
     End Sub
 
     Private Function Depts(id As Integer) As String
@@ -29,6 +29,8 @@ Public Class UsersTests
         Assert.AreEqual(id, users.GetUserByUsernameAndPassword("u8ann", "pw1").usrID)
         Assert.AreEqual(0, users.GetUserByUsernameAndPassword("u8ann", "pw2").usrID)
         Assert.AreEqual(0, users.GetUserByUsernameAndPassword("u8nobody", "pw1").usrID)
+        Assert.AreEqual({1, 0}, {users.GetUserByNameAndPass("u8ann", "pw1").Tables(0).Rows.Count, users.GetUserByNameAndPass("u8ann", "pw2").Tables(0).Rows.Count})
+        Assert.That(TestDb.Exec("SELECT Salt FROM tblusers WHERE AutoID = @p0", values:={id}), [Is].GreaterThan(510), "salt beyond two bytes' sum")
 
         Dim u = users.GetUserByID(id)
         u.Update(id, "u8ann", 81002, "", 4, "Ann Two", 0, "Active", True, u.usrSalt, u.usrHash, False)
@@ -37,14 +39,26 @@ Public Class UsersTests
                         String.Join("|", users.GetUserFullname("u8ann"), u.usrSecurityCode, u.usrPass, u.usrEmail, u.usrRestricted))
         Assert.AreEqual(id, users.GetUserByUsernameAndPassword("u8ann", "pw1").usrID)
 
-        u.UpdateUserPass("u8ann", "pw2")
+        users.UpdateUserPass("u8ann", "pw2")
         Assert.AreEqual(id, users.GetUserByUsernameAndPassword("u8ann", "pw2").usrID)
         Assert.AreEqual(0, users.GetUserByUsernameAndPassword("u8ann", "pw1").usrID)
 
         users.Delete("u8ann", "81001")
-        Assert.AreEqual(id, users.GetUserByID(id).usrID, "wrong card number deletes nothing")
+        Assert.AreEqual(id, New ClsUsers(TestDb.ConnString).GetUserByID(id).usrID, "wrong card number deletes nothing")
         users.Delete("u8ann", u.usrPass)
         Assert.AreEqual(0, users.GetUserByID(id).usrID)
+    End Sub
+
+    <Test>
+    Public Sub AdminAndSaltZeroUserKeepTheirLoginThroughPasswordChangeAndUpdate()
+        Dim admin = AddUser("admin", 0, "old", 9, "Active")
+        users.UpdateAdminPass("new")
+        Assert.AreEqual(admin, users.GetUserByUsernameAndPassword("admin", "new").usrID)
+        Dim id = AddUser("u8zero", 0, "x", 1, "Active")
+        TestDb.Exec("UPDATE tblusers SET Salt = 0, Hash = @p0 WHERE AutoID = @p1", values:={users.ComputeSaltedHash("pw", 0), id})
+        Dim u = users.GetUserByID(id)
+        u.Update(id, "u8zero", 0, "", 1, "Zero", 0, "Active", False, u.usrSalt, u.usrHash, False)
+        Assert.AreEqual(id, users.GetUserByUsernameAndPassword("u8zero", "pw").usrID)
     End Sub
 
     <Test>

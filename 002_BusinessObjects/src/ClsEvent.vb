@@ -11,8 +11,8 @@ Public Class ClsEvent
     Dim conn As New MySqlConnection
     Dim da As New MySqlDataAdapter
     ''' <summary>
-    ''' Every Fill adds to this one DataSet, so rows from earlier queries on the same instance are
-    ''' still there when a later query returns it.
+    ''' Each query fills a new DataSet here, so no rows or columns of an earlier query on the same
+    ''' instance are returned again.
     ''' </summary>
     Dim ds As New DataSet
     Dim connString As String
@@ -65,6 +65,8 @@ Public Class ClsEvent
 
         Catch ex As Exception
             Throw ex
+        Finally
+            conn.Close()
         End Try
     End Sub
 
@@ -172,7 +174,9 @@ Public Class ClsEvent
             cmd.Connection = conn
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "usp_SelectEvents"
+            cmd.Parameters.Clear()
             da.SelectCommand = cmd
+            ds = New DataSet
             da.Fill(ds)
 
             ' The Finally block closes the connection after the fill. The DataSet stays usable
@@ -194,7 +198,9 @@ Public Class ClsEvent
             cmd.Connection = conn
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "usp_SelectEventsPartial"
+            cmd.Parameters.Clear()
             da.SelectCommand = cmd
+            ds = New DataSet
             da.Fill(ds)
 
             Return ds
@@ -217,6 +223,7 @@ Public Class ClsEvent
             cmd.Parameters.Clear()
             cmd.Parameters.Add("imod", MySqlDbType.VarChar, 20).Value = imod
             da.SelectCommand = cmd
+            ds = New DataSet
             da.Fill(ds)
 
             Return ds
@@ -239,6 +246,7 @@ Public Class ClsEvent
             cmd.Parameters.Clear()
             cmd.Parameters.Add("evtType", MySqlDbType.VarChar, 20).Value = evtType
             da.SelectCommand = cmd
+            ds = New DataSet
             da.Fill(ds)
 
             Return ds
@@ -261,6 +269,7 @@ Public Class ClsEvent
             cmd.Parameters.Clear()
             cmd.Parameters.Add("imod", MySqlDbType.VarChar, 20).Value = imod
             da.SelectCommand = cmd
+            ds = New DataSet
             da.Fill(ds)
 
             Return ds
@@ -283,6 +292,7 @@ Public Class ClsEvent
             cmd.Parameters.Clear()
             cmd.Parameters.Add("evtType", MySqlDbType.VarChar, 20).Value = evtType
             da.SelectCommand = cmd
+            ds = New DataSet
             da.Fill(ds)
 
             Return ds

@@ -271,8 +271,11 @@ Public Class ClsOrders
             Me.cmd.CommandType = CommandType.StoredProcedure
             Me.cmd.CommandText = "usp_SelectDshSalesOrdOpen"
             Me.cmd.Connection = Me.conn
+            Me.cmd.Parameters.Clear()
             Me.da.SelectCommand = Me.cmd
-            ' Fill opens the connection if it is closed and closes it again afterwards.
+            ' Fill opens the connection if it is closed and closes it again afterwards. A new
+            ' DataSet keeps the rows of earlier queries out.
+            Me.ds = New DataSet
             da.Fill(ds)
             Return Me.ds
 
@@ -300,6 +303,7 @@ Public Class ClsOrders
             cmd.Parameters.Add("pn", MySqlDbType.VarChar, 12).Value = pn
             cmd.Connection = conn
             da.SelectCommand = cmd
+            ds = New DataSet
             da.Fill(ds)
             Return ds
         Catch ex As Exception

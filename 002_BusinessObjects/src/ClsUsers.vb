@@ -453,6 +453,9 @@ Public Class ClsUsers
             conn.Open()
             cmd.Connection = conn
 
+            'Clear Parameters
+            cmd.Parameters.Clear()
+
             'Add User Parameters
             cmd.Parameters.Add("Username", MySql.Data.MySqlClient.MySqlDbType.VarChar, 15).Value = usrUserName
             If usraccesscardno = 0 Then
@@ -510,6 +513,8 @@ Public Class ClsUsers
             conn.Close()
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
     Public Sub InsertNote(ByVal UserID As Integer)
@@ -522,6 +527,9 @@ Public Class ClsUsers
             conn.Close()
             conn.Open()
             cmd.Connection = conn
+
+            'Clear Parameters
+            cmd.Parameters.Clear()
 
             'Add User Parameters
             cmd.Parameters.Add("iTag", MySql.Data.MySqlClient.MySqlDbType.VarChar, 30).Value = UsrTag
@@ -541,7 +549,7 @@ Public Class ClsUsers
         Try
             'Set up parameters
             Dim sparam(0) As MySql.Data.MySqlClient.MySqlParameter
-            sparam(0) = New MySql.Data.MySqlClient.MySqlParameter("iHash", ComputeSaltedHash(pass, Me.salt))
+            sparam(0) = New MySql.Data.MySqlClient.MySqlParameter("iHash", ComputeSaltedHash(pass, GetUserByNameAsUser("admin").usrSalt))
 
             'Create data access class
             Dim da As New DataLayer.DataAccess(Me.connString)
@@ -557,7 +565,7 @@ Public Class ClsUsers
             'Set up parameters
             Dim sparam(1) As MySql.Data.MySqlClient.MySqlParameter
             sparam(0) = New MySql.Data.MySqlClient.MySqlParameter("iUsr", iUsr)
-            sparam(1) = New MySql.Data.MySqlClient.MySqlParameter("iHash", ComputeSaltedHash(pass, Me.salt))
+            sparam(1) = New MySql.Data.MySqlClient.MySqlParameter("iHash", ComputeSaltedHash(pass, GetUserByNameAsUser(iUsr).usrSalt))
 
             'Create data access class
             Dim da As New DataLayer.DataAccess(Me.connString)
@@ -603,7 +611,7 @@ Public Class ClsUsers
             cmd.Parameters.Add("accountStatus", MySql.Data.MySqlClient.MySqlDbType.VarChar, 10).Value = accountStatus
 
             cmd.Parameters.Add("iEmail", MySql.Data.MySqlClient.MySqlDbType.VarChar, 75).Value = eml
-            If salt = 0 Then salt = CreateRandomSalt()
+            If salt = 0 And changeHash Then salt = CreateRandomSalt()
             cmd.Parameters.Add("iSalt", MySql.Data.MySqlClient.MySqlDbType.Int24).Value = salt
             cmd.Parameters.Add("iHash", MySql.Data.MySqlClient.MySqlDbType.VarChar, 255).Value = If(changeHash, ComputeSaltedHash(pass, salt), hash)
             cmd.Parameters.Add("iRestricted", MySql.Data.MySqlClient.MySqlDbType.Int24).Value = restricted
@@ -627,6 +635,9 @@ Public Class ClsUsers
             conn.Close()
             conn.Open()
             cmd.Connection = conn
+
+            'Clear Parameters
+            cmd.Parameters.Clear()
 
             'Add User Parameters
             cmd.Parameters.Add("iUser", MySql.Data.MySqlClient.MySqlDbType.VarChar, 15).Value = user
@@ -679,6 +690,7 @@ Public Class ClsUsers
             cmd.Connection = conn
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "usp_SelectUsers"
+            cmd.Parameters.Clear()
 
             da.SelectCommand = cmd
 
@@ -701,6 +713,7 @@ Public Class ClsUsers
             cmd.Connection = conn
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "usp_SelectActiveUsers"
+            cmd.Parameters.Clear()
 
             da.SelectCommand = cmd
 
@@ -723,6 +736,7 @@ Public Class ClsUsers
             cmd.Connection = conn
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "usp_SelectActiveUsrDDL"
+            cmd.Parameters.Clear()
 
             da.SelectCommand = cmd
 
@@ -744,6 +758,7 @@ Public Class ClsUsers
             cmd.Connection = conn
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "usp_SelectActiveUsrID"
+            cmd.Parameters.Clear()
 
             da.SelectCommand = cmd
 
@@ -765,6 +780,7 @@ Public Class ClsUsers
             cmd.Connection = conn
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "usp_SelectActiveUsr"
+            cmd.Parameters.Clear()
 
             da.SelectCommand = cmd
 
@@ -789,6 +805,7 @@ Public Class ClsUsers
             cmd.CommandText = "usp_SelectUserByID"
 
             'Setup Connection Object
+            conn.Close()
             conn.Open()
             cmd.Connection = conn
 
@@ -850,6 +867,7 @@ Public Class ClsUsers
             cmd.CommandText = "usp_SelectUserByEAC"
 
             'Setup Connection Object
+            conn.Close()
             conn.Open()
             cmd.Connection = conn
 
@@ -998,7 +1016,7 @@ Public Class ClsUsers
             'Set up parameters
             Dim sparam(1) As MySql.Data.MySqlClient.MySqlParameter
             sparam(0) = New MySql.Data.MySqlClient.MySqlParameter("iUser", user)
-            sparam(1) = New MySql.Data.MySqlClient.MySqlParameter("iHash", cus.usrHash)
+            sparam(1) = New MySql.Data.MySqlClient.MySqlParameter("iHash", ComputeSaltedHash(pass, cus.usrSalt))
 
             'Create data access class
             Dim da As New DataLayer.DataAccess(Me.connString)
@@ -1170,18 +1188,18 @@ Public Class ClsUsers
 #Region "Password Salt and Hash"
 
     Private Function CreateRandomSalt() As Integer
-        Dim saltValue(1) As Byte
+        Dim saltValue(3) As Byte
         Dim rng As New Security.Cryptography.RNGCryptoServiceProvider
         rng.GetBytes(saltValue)
-        Return Convert.ToInt32(saltValue(0)) + Convert.ToInt32(saltValue(1))
+        Return BitConverter.ToInt32(saltValue, 0) And Integer.MaxValue
     End Function
     Public Function ComputeSaltedHash(ByVal _password As String, ByVal _salt As Integer) As String
         Dim asciiEncoder As System.Text.ASCIIEncoding = New System.Text.ASCIIEncoding
         Dim key As Byte() = asciiEncoder.GetBytes(_password)
         Dim saltBytes(4) As Byte
-        saltBytes(0) = _salt >> 24
-        saltBytes(1) = _salt >> 16
-        saltBytes(2) = _salt >> 8
+        saltBytes(0) = (_salt >> 24) And &HFF
+        saltBytes(1) = (_salt >> 16) And &HFF
+        saltBytes(2) = (_salt >> 8) And &HFF
         saltBytes(3) = 0
 
         Dim newKey(key.Length + saltBytes.Length) As Byte
