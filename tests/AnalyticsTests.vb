@@ -1,4 +1,4 @@
-''' <summary>J3 analytics tiles, G12 busiest sector.</summary>
+''' <summary>Analytics tiles (Dash > Analytics, FrmAnalyticsSnapIn), the busiest sector among them.</summary>
 <TestFixture>
 Public Class AnalyticsTests
     <SetUp>

@@ -1,4 +1,4 @@
-''' <summary>J9 data connection check, J10 backup.</summary>
+''' <summary>Data connection check (FrmFileMdiDC) and backup (FrmFileMdiDBK).</summary>
 <TestFixture>
 Public Class BackupTests
     Private dir As String

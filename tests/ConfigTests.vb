@@ -1,4 +1,4 @@
-''' <summary>J11 support email, J12 email configuration, J13 audio alert configuration.</summary>
+''' <summary>Support email (FrmTS), email configuration (FrmEml) and audio alert configuration (FrmAudioCfg).</summary>
 <TestFixture>
 Public Class ConfigTests
     <SetUp>

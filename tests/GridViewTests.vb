@@ -1,4 +1,4 @@
-''' <summary>J8 delivery grid views (Dash and Monitoring > Grid View, FrmOrderGridView) and J14 the event log (FrmEvents).</summary>
+''' <summary>Delivery grid views (Dash and Monitoring > Grid View, FrmOrderGridView) and the event log (FrmEvents).</summary>
 <TestFixture>
 Public Class GridViewTests
     Private main As FrmMain

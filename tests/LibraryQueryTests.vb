@@ -1,4 +1,4 @@
-''' <summary>J20 event queries and upkeep (ClsEvent), J21 order queries and updates (ClsOrders).</summary>
+''' <summary>Event queries and upkeep (ClsEvent), order queries and updates (ClsOrders).</summary>
 <TestFixture>
 Public Class LibraryQueryTests
     <SetUp>

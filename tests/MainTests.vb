@@ -1,4 +1,4 @@
-''' <summary>J1 start and login, J2 activation banner, J15 settings, J16 exit.</summary>
+''' <summary>Start and login, activation banner, settings, exit.</summary>
 <TestFixture>
 Public Class MainTests
     <SetUp>

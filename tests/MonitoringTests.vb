@@ -1,4 +1,4 @@
-''' <summary>J4-J7 delivery monitoring, through Monitoring > Monitor Deliveries (FrmOrders) and its dialogs.</summary>
+''' <summary>Delivery monitoring, through Monitoring > Monitor Deliveries (FrmOrders) and its dialogs.</summary>
 <TestFixture>
 Public Class MonitoringTests
     Private main As FrmMain

@@ -1,4 +1,4 @@
-''' <summary>J17-J19: users, their departments and notes, through ClsUsers as a library caller uses it.</summary>
+''' <summary>Users, their departments and notes, through ClsUsers as a library caller uses it.</summary>
 <TestFixture>
 Public Class UsersTests
     Private ReadOnly users As New ClsUsers(TestDb.ConnString)
