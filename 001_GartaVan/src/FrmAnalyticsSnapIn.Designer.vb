@@ -60,7 +60,7 @@ Partial Class FrmAnalyticsSnapIn
         Me.tiAppVersion = New DevExpress.XtraEditors.TileItem()
         Me.tiDelLast48 = New DevExpress.XtraEditors.TileItem()
         Me.tiDelLast72 = New DevExpress.XtraEditors.TileItem()
-        Me.toDel7Day = New DevExpress.XtraEditors.TileItem()
+        Me.tiDel7Day = New DevExpress.XtraEditors.TileItem()
         Me.tiDel90Day = New DevExpress.XtraEditors.TileItem()
         Me.tiNoDelOpen = New DevExpress.XtraEditors.TileItem()
         Me.tiNoDelLast24 = New DevExpress.XtraEditors.TileItem()
@@ -116,7 +116,7 @@ Partial Class FrmAnalyticsSnapIn
         Me.TileGroupStats1.Items.Add(Me.tiAppVersion)
         Me.TileGroupStats1.Items.Add(Me.tiDelLast48)
         Me.TileGroupStats1.Items.Add(Me.tiDelLast72)
-        Me.TileGroupStats1.Items.Add(Me.toDel7Day)
+        Me.TileGroupStats1.Items.Add(Me.tiDel7Day)
         Me.TileGroupStats1.Items.Add(Me.tiDel90Day)
         Me.TileGroupStats1.Items.Add(Me.tiNoDelOpen)
         Me.TileGroupStats1.Items.Add(Me.tiNoDelLast24)
@@ -222,17 +222,17 @@ Partial Class FrmAnalyticsSnapIn
         Me.tiDelLast72.ItemSize = DevExpress.XtraEditors.TileItemSize.Medium
         Me.tiDelLast72.Name = "tiDelLast72"
         '
-        'toDel7Day
+        'tiDel7Day
         '
-        Me.toDel7Day.AppearanceItem.Normal.BackColor = System.Drawing.Color.Blue
-        Me.toDel7Day.AppearanceItem.Normal.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold)
-        Me.toDel7Day.AppearanceItem.Normal.Options.UseBackColor = True
-        Me.toDel7Day.AppearanceItem.Normal.Options.UseFont = True
+        Me.tiDel7Day.AppearanceItem.Normal.BackColor = System.Drawing.Color.Blue
+        Me.tiDel7Day.AppearanceItem.Normal.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.tiDel7Day.AppearanceItem.Normal.Options.UseBackColor = True
+        Me.tiDel7Day.AppearanceItem.Normal.Options.UseFont = True
         TileItemElement9.Text = "Deliveries Last 7 Days"
-        Me.toDel7Day.Elements.Add(TileItemElement9)
-        Me.toDel7Day.Id = 12
-        Me.toDel7Day.ItemSize = DevExpress.XtraEditors.TileItemSize.Medium
-        Me.toDel7Day.Name = "toDel7Day"
+        Me.tiDel7Day.Elements.Add(TileItemElement9)
+        Me.tiDel7Day.Id = 12
+        Me.tiDel7Day.ItemSize = DevExpress.XtraEditors.TileItemSize.Medium
+        Me.tiDel7Day.Name = "tiDel7Day"
         '
         'tiDel90Day
         '
@@ -551,7 +551,7 @@ Partial Class FrmAnalyticsSnapIn
     Friend WithEvents tiDel90Day As DevExpress.XtraEditors.TileItem
     Friend WithEvents tiBusyLocMonth As DevExpress.XtraEditors.TileItem
     Friend WithEvents tiDelLast48 As DevExpress.XtraEditors.TileItem
-    Friend WithEvents toDel7Day As DevExpress.XtraEditors.TileItem
+    Friend WithEvents tiDel7Day As DevExpress.XtraEditors.TileItem
     Friend WithEvents tiDelLast72 As DevExpress.XtraEditors.TileItem
     Friend WithEvents tiNoDelOpen As DevExpress.XtraEditors.TileItem
     Friend WithEvents tiWeather24 As DevExpress.XtraEditors.TileItem

@@ -100,7 +100,7 @@ Public Class FrmAnalyticsSnapIn
                 tiDeliveriesMonth.Text = "Deliveries This Month" & vbCrLf & vbCrLf & "$" & Launch.GetDelSlsMonth.ToString
                 tiDelLast48.Text = "Deliveries Last 48 Hrs" & vbCrLf & vbCrLf & "$" & Launch.GetDelSlsLast48.ToString
                 tiDelLast72.Text = "Deliveries Last 72 Hrs" & vbCrLf & vbCrLf & "$" & Launch.GetDelSlsLast72.ToString
-                toDel7Day.Text = "Deliveries Last 7 Days" & vbCrLf & vbCrLf & "$" & Launch.GetDelSlsLast7Day.ToString
+                tiDel7Day.Text = "Deliveries Last 7 Days" & vbCrLf & vbCrLf & "$" & Launch.GetDelSlsLast7Day.ToString
                 tiDel90Day.Text = "Deliveries Last 90 Days" & vbCrLf & vbCrLf & "$" & Launch.GetDelSlsLast90Day.ToString
 
                 ' These are counts, so they carry no currency sign.

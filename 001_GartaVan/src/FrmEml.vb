@@ -18,17 +18,17 @@ Public Class FrmEml
             Try
                 Cursor = Cursors.WaitCursor
 
-                Dim postaby As New ClsCR(myConnString)
-                postaby = postaby.GetSingleItem
+                Dim cr As New ClsCR(myConnString)
+                cr = cr.GetSingleItem
 
-                txtServer.Text = postaby.crSmtpServer
+                txtServer.Text = cr.crSmtpServer
                 ' If crSmtpAuth cannot convert to Boolean, the catch below runs and the fields
                 ' after this one stay blank.
-                chkAuth.Checked = CBool(postaby.crSmtpAuth)
-                txtPort.Text = postaby.crSmtpPort
-                txtUser.Text = postaby.crSmtpUser
-                txtPass.Text = postaby.crSmtpPass
-                txtReply.Text = postaby.crSmtpReply
+                chkAuth.Checked = CBool(cr.crSmtpAuth)
+                txtPort.Text = cr.crSmtpPort
+                txtUser.Text = cr.crSmtpUser
+                txtPass.Text = cr.crSmtpPass
+                txtReply.Text = cr.crSmtpReply
 
                 Cursor = Cursors.Default
             Catch ex As Exception
@@ -58,10 +58,10 @@ Public Class FrmEml
             Try
                 Cursor = Cursors.WaitCursor
 
-                Dim postaby As New ClsCR(myConnString)
+                Dim cr As New ClsCR(myConnString)
                 ' CInt throws on an empty or non-numeric port; that lands in the catch below, so
                 ' nothing is saved and the form stays open with the edits intact.
-                postaby.UpdateEml(txtServer.Text, chkAuth.Checked, CInt(txtPort.Text), txtUser.Text, txtPass.Text, txtReply.Text)
+                cr.UpdateEml(txtServer.Text, chkAuth.Checked, CInt(txtPort.Text), txtUser.Text, txtPass.Text, txtReply.Text)
 
                 Cursor = Cursors.Default
                 ' Reached only when the update call returned without throwing.

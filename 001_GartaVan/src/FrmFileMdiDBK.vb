@@ -7,7 +7,7 @@ Public Class FrmFileMdiDBK
                                                              ".Bmp", ".Gif", ".Jpg", ".Jpeg", ".Png", ".Tif", ".Tiff",
                                                              ".EXE", ".Exe", ".exe", ".BAT", ".Bat", ".bat", ".DLL", ".Dll", ".dll", ".DAT", ".Dat", ".dat"}
 
-    Private Sub FrmMdiDBK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmFileMdiDBK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         LoadForm()
     End Sub

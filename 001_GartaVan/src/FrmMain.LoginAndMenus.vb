@@ -83,7 +83,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Dim graceDays As Integer = -1
     Dim graceclose As Boolean = False
-    Private Sub FrmMainMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' In Visual Basic a Nothing string also equals "", so unset settings get the defaults
             ' too.

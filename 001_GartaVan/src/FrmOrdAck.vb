@@ -128,8 +128,8 @@ Public Class FrmOrdAck
                 Cursor = Cursors.WaitCursor
                 Dim order As New ClsOrders(ModGlobals.myConnString)
                 ' The flag is True only when the notes box holds any text.
-                Dim notes As Boolean = If(txtNotes.Text <> "", True, False)
-                order.UpdateOrderByAutoID(iAutoID, txtDriver.Text, txtNotes.Text, notes)
+                Dim flagged As Boolean = txtNotes.Text <> ""
+                order.UpdateOrderByAutoID(iAutoID, txtDriver.Text, txtNotes.Text, flagged)
                 ' MainForm must be the instance that shows the lists. The default is a separate
                 ' new FrmOrders, so refreshing that one changes nothing on screen.
                 MainForm.LoadOpenOrders()
@@ -167,10 +167,10 @@ Public Class FrmOrdAck
                 storeorder.UpdateOrderDNS(CInt(txtOrderNo.Text))
                 Try
                     'update local copy of record
-                    Dim notes As Boolean = If(txtNotes.Text <> "", True, False)
+                    Dim flagged As Boolean = txtNotes.Text <> ""
                     ' A failure here is only reported. The lists are still refreshed and the form
                     ' closes, because the store has already been updated.
-                    order.UpdateOrderByAutoID(iAutoID, txtDriver.Text, txtNotes.Text, notes)
+                    order.UpdateOrderByAutoID(iAutoID, txtDriver.Text, txtNotes.Text, flagged)
                 Catch ex As Exception
                     Cursor = Cursors.Default
                     ModGlobals.ShowTouchPrompt("Unable To Acknowledge the Delivery" & vbNewLine & vbNewLine &

@@ -182,11 +182,11 @@ Public Class FrmOrders
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Try
             Timer2.Stop()
-            Dim singleitem As New BusinessObjects.ClsCR(myConnString)
-            singleitem = singleitem.GetSingleItem
+            Dim cr As New BusinessObjects.ClsCR(myConnString)
+            cr = cr.GetSingleItem
             ' Background play returns immediately, so the tick does not wait for the sound to
             ' finish.
-            My.Computer.Audio.Play(singleitem.crAudio, AudioPlayMode.Background)
+            My.Computer.Audio.Play(cr.crAudio, AudioPlayMode.Background)
             Timer2.Start()
         Catch ex As Exception
             Timer2.Start()
