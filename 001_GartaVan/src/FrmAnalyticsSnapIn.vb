@@ -58,8 +58,6 @@ Public Class FrmAnalyticsSnapIn
             ' refresh can leave a mix of old and new figures.
             Try
                 Me.Cursor = Cursors.WaitCursor
-                Dim dbCo As New MySql.Data.MySqlClient.MySqlConnection(myConnString)
-                Dim Dtbk As String = settings.LastBackup
 
                 ' Setting Text replaces the whole designer caption, so every tile rebuilds its
                 ' title, a blank line and then the value.

@@ -40,10 +40,8 @@ Public Class FrmFileMdiDBK
                     txtLSB.Text = "Never Performed"
                     txtLSR.Text = "Never Performed"
                 Else
-                    Dim tzd As Date
-                    tzd = CDate(settings.LastBackup)
-                    txtLSB.Text = tzd.ToString("dd-MMM-yyyy hh:mm tt")
-                    txtLSR.Text = tzd.ToString("dd-MMM-yyyy hh:mm tt")
+                    txtLSB.Text = settings.LastBackup.ToString("dd-MMM-yyyy hh:mm tt")
+                    txtLSR.Text = settings.LastBackup.ToString("dd-MMM-yyyy hh:mm tt")
                 End If
 
 
@@ -213,7 +211,7 @@ Public Class FrmFileMdiDBK
                         End If
                         ' With the default Maximum of 100 the bar fills in about 10 s and then
                         ' starts over until the worker finishes.
-                        If ProgressBar1.Value = 100 And BackgroundWorker1.IsBusy Then
+                        If ProgressBar1.Value = ProgressBar1.Maximum And BackgroundWorker1.IsBusy Then
                             ProgressBar1.Value = ProgressBar1.Minimum
                         End If
                     Loop
@@ -236,13 +234,11 @@ Public Class FrmFileMdiDBK
         brfail = False
         Try
 
-            Dim curDate As String
-            curDate = DateString
             ' Names the file as folder, backslash, the current date in MM-dd-yyyy form,
             ' underscore, then the typed name. For example, "D:\Bk" and "shop.bak" give
             ' "D:\Bk\MM-dd-yyyy_shop.bak". This runs off the UI thread, so it reads the folder and
             ' name that RunBackup saved from the boxes rather than the boxes themselves.
-            da.BackUP(settings.BackupPath & "\" & curDate & "_" & settings.Filename)
+            da.BackUP(settings.BackupPath & "\" & DateString & "_" & settings.Filename)
         Catch ex As Exception
             ' Any exception only sets the flag, so the completed handler must check brfail rather
             ' than e.Error.
@@ -269,10 +265,8 @@ Public Class FrmFileMdiDBK
             ' The time is saved before the event is written, so it stays stored if logging throws.
             settings.LastBackup = Now()
             settings.Save()
-            Dim tzd As Date
-            ' Re-reading the saved value keeps the box in the same format LoadForm uses.
-            tzd = CDate(settings.LastBackup)
-            txtLSB.Text = tzd.ToString("dd-MMM-yyyy hh:mm tt")
+            ' The box shows the saved value in the same format LoadForm uses.
+            txtLSB.Text = settings.LastBackup.ToString("dd-MMM-yyyy hh:mm tt")
             Event1.InsertLocalEvent("Backup", "Application", "Manual Data Backup Performed")
 
             ' A full bar marks success. A failure empties the bar instead.

@@ -237,7 +237,6 @@ Partial Public Class FrmMain
                 Dim lblCo As String = cr.crNameEdit
                 Dim lblDatabase As String = "Database: " & settings.Dbase
                 Dim lblServer As String = "Server: " & settings.HostIP
-                Dim window1 As New FrmFileMdiDC
                 Try
                     Dim chkActive As System.Windows.Forms.Form
                     chkActive = CheckOpenStatus("FrmFileMdiDC")

@@ -39,9 +39,8 @@ Public Class FrmOrders
             ' part way through.
             Timer1.Stop()
             Timer2.Stop()
-            Dim dtOrds As DataTable = Nothing
             Dim sysOrd As BusinessObjects.ClsOrders = New BusinessObjects.ClsOrders(myConnString)
-            dtOrds = sysOrd.GetOpenOrdersForGridView.Tables(0)
+            Dim dtOrds As DataTable = sysOrd.GetOpenOrdersForGridView.Tables(0)
             ' Clearing the data source and the columns makes the grid regenerate its columns from
             ' the new table, so all captions and formats below are applied again on every load.
             ' Each named column must exist in the returned table. A missing one makes Columns
@@ -248,10 +247,9 @@ Public Class FrmOrders
                 frm.iAutoID = txtRecord.Text
                 frm.ShowDialog()
             Else
-                Dim ts As New TimeSpan
                 ' agedtime is captured when the row gets focus, but the age is measured again here
                 ' at click time.
-                ts = Now.Subtract(agedtime)
+                Dim ts As TimeSpan = Now.Subtract(agedtime)
                 ' The order counts as aged after two hours. The Days test is needed because Hours
                 ' only runs from 0 to 23, so 1 day 0 h 10 m has Hours = 0. 1 h 59 m is not aged.
                 If ts.Days > 0 Or ts.Hours >= 2 Then
@@ -279,13 +277,7 @@ Public Class FrmOrders
     End Sub
 
     Private Sub VerifyAudio()
-        Dim loadsnd As Boolean = False
         If dgv.RowCount > 0 Then
-            loadsnd = True
-        Else
-            loadsnd = False
-        End If
-        If loadsnd = True Then
             Timer2.Start()
         Else
             My.Computer.Audio.Stop()
@@ -344,28 +336,25 @@ Public Class FrmOrders
     Private Sub DgvAck_RowCellStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles dgvack.RowCellStyle
         On Error Resume Next
         Dim gv As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
-        Dim rowage As String
-        Dim iAutoID As Integer = gv.GetRowCellDisplayText(e.RowHandle, gv.Columns("AutoID"))
-        Dim OrdType As String = gv.GetRowCellDisplayText(e.RowHandle, gv.Columns("OrderType"))
+        Dim rowage As Double
         Dim dtnow As DateTime = Now
         Dim dtOrd As DateTime = gv.GetRowCellDisplayText(e.RowHandle, gv.Columns("OrderDate"))
         Dim ordstat As String = gv.GetRowCellDisplayText(e.RowHandle, gv.Columns("OrdStatus"))
         ' The age is measured in minutes from the displayed OrderDate text, which has no seconds,
-        ' so an order placed at 10:04:50 counts from 10:04. The result is kept as a string and
-        ' converted back with CDbl for each band test.
+        ' so an order placed at 10:04:50 counts from 10:04.
         rowage = (dtnow - dtOrd).TotalMinutes
         ' Colour bands by age in minutes: under 15 is lavender, 15 to under 20 is yellow, 20 to
         ' under 31 is red, and 31 or more is purple. For example, 25 minutes is red.
-        If CDbl(rowage) < 15 Then
+        If rowage < 15 Then
             e.Appearance.BackColor = Color.Lavender
             e.Appearance.ForeColor = Color.Black
-        ElseIf CDbl(rowage) >= 15 And CDbl(rowage) < 20 Then
+        ElseIf rowage >= 15 And rowage < 20 Then
             e.Appearance.BackColor = Color.Yellow
             e.Appearance.ForeColor = Color.Black
-        ElseIf CDbl(rowage) >= 20 And CDbl(rowage) < 31 Then
+        ElseIf rowage >= 20 And rowage < 31 Then
             e.Appearance.BackColor = Color.Red
             e.Appearance.ForeColor = Color.White
-        ElseIf CDbl(rowage) >= 31 Then
+        ElseIf rowage >= 31 Then
             e.Appearance.BackColor = Color.Purple
             e.Appearance.ForeColor = Color.White
         End If
@@ -447,8 +436,7 @@ Public Class FrmOrders
             agedtime = dgvack.GetRowCellValue(dgvack.FocusedRowHandle, "OrderDate")
             acknowledged = False
             tspAck.Enabled = False
-            Dim ts As New TimeSpan
-            ts = Now.Subtract(agedtime)
+            Dim ts As TimeSpan = Now.Subtract(agedtime)
             If ordstatack = "Cancelled" Then
                 tspClose.Enabled = True
             Else
@@ -472,8 +460,7 @@ Public Class FrmOrders
         ' Reading the focused row directly means a focus change from code, such as after a reload,
         ' also updates the selection.
         agedtime = dgvack.GetDataRow(e.FocusedRowHandle)("OrderDate")
-        Dim ts As New TimeSpan
-        ts = Now.Subtract(agedtime)
+        Dim ts As TimeSpan = Now.Subtract(agedtime)
         If ordstatack = "Cancelled" Then
             tspClose.Enabled = True
         Else
@@ -493,8 +480,7 @@ Public Class FrmOrders
             tspClose.Enabled = True
             tspClose.PerformClick()
         Else
-            Dim ts As New TimeSpan
-            ts = Now.Subtract(agedtime)
+            Dim ts As TimeSpan = Now.Subtract(agedtime)
             If ts.Days > 0 Or ts.Hours >= 2 Then
                 tspClose.Enabled = True
                 tspClose.PerformClick()

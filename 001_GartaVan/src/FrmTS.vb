@@ -38,15 +38,14 @@ Public Class FrmTS
             If CBool(ourCR.crSmtpAuth) Then
                 SmtpServer.Credentials = New Net.NetworkCredential(ourCR.crSmtpUser, ourCR.crSmtpPass)
             End If
-            mail = New MailMessage()
-            mail.From = New MailAddress(ourCR.crEml.ToString())
+            mail.From = New MailAddress(ourCR.crEml)
             mail.To.Clear()
             mail.To.Add("support@helpdesk.example")
             mail.Subject = "Request for Technical Support from " & ourCR.crNameEdit & " for ElroNix " & My.Application.Info.Version.ToString
             ' The phone text keeps the mask literals, for example (555) 123-4567.
             mail.Body = "Primary Contact: " & txtPrimaryContact.Text & vbNewLine & vbNewLine & txtPhone.Text & vbNewLine & vbNewLine & txtMessage.Text _
                     & vbNewLine & vbNewLine & ourCR.crNameEdit _
-                    & vbNewLine & ourCR.crCity & Chr(13) & Chr(10) & "Module: " & ourCR.crModule & "Store ID: " & ourCR.crStoreID & vbNewLine & "Last OCheck: " & ourCR.crLastOCheck
+                    & vbNewLine & ourCR.crCity & vbCrLf & "Module: " & ourCR.crModule & "Store ID: " & ourCR.crStoreID & vbNewLine & "Last OCheck: " & ourCR.crLastOCheck
             SmtpServer.Send(mail)
             mail.Dispose()
             SmtpServer.Dispose()
@@ -89,7 +88,7 @@ Public Class FrmTS
             System.Diagnostics.Process.Start(txtPathSrv.Text)
             Application.Exit()
         Catch ex As Exception
-            Call ShowTouchPrompt("Downloaded File Has Been Moved or Deleted" & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Browse to New Folder or Redownload", "ElroNix", True, "OK", "", False, 0, True)
+            Call ShowTouchPrompt("Downloaded File Has Been Moved or Deleted" & vbCrLf & vbCrLf & "Browse to New Folder or Redownload", "ElroNix", True, "OK", "", False, 0, True)
         End Try
 
     End Sub
@@ -99,7 +98,7 @@ Public Class FrmTS
             System.Diagnostics.Process.Start(txtPathWrk.Text)
             Application.Exit()
         Catch ex As Exception
-            Call ShowTouchPrompt("Downloaded File Has Been Moved or Deleted" & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Browse to New Folder or Redownload", "ElroNix", True, "OK", "", False, 0, True)
+            Call ShowTouchPrompt("Downloaded File Has Been Moved or Deleted" & vbCrLf & vbCrLf & "Browse to New Folder or Redownload", "ElroNix", True, "OK", "", False, 0, True)
         End Try
     End Sub
 

@@ -26,7 +26,7 @@ Public Class ClsEvent
     ''' This defaults to this computer's name. InsertLocalEvent records this field rather than a
     ''' value passed on each call.
     ''' </summary>
-    Public Machine As String = Environment.MachineName.ToString
+    Public Machine As String = Environment.MachineName
 
     Public Sub New(ByVal myConnString As String)
         conn.ConnectionString = myConnString

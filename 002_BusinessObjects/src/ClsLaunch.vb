@@ -16,14 +16,13 @@ Public Class ClsLaunch
 
     Public Function GetVersion() As String
         Try
-            Dim vers As String = ""
             ' Only the Rel column of the first row is used. With no rows the result is an empty
             ' string.
             Dim ds As DataSet = da.GetDataSet("usp_LaunchVersion", CommandType.StoredProcedure, Nothing)
             If ds.Tables(0).Rows.Count > 0 Then
                 Return ds.Tables(0).Rows(0).Item("Rel")
             End If
-            Return vers
+            Return ""
         Catch ex As Exception
             Throw ex
         End Try
@@ -140,12 +139,11 @@ Public Class ClsLaunch
     ''' </summary>
     Private Function GetCount(ByVal iSP As String) As Integer
         Try
-            Dim cnt As Integer = 0
             Dim ds As DataSet = da.GetDataSet(iSP, CommandType.StoredProcedure, Nothing)
             If ds.Tables(0).Rows.Count > 0 Then
                 Return ds.Tables(0).Rows(0).Item("Cnt")
             End If
-            Return cnt
+            Return 0
         Catch ex As Exception
             Throw ex
         End Try
@@ -157,12 +155,11 @@ Public Class ClsLaunch
     ''' </summary>
     Private Function ReturnDecimal(ByVal iSP As String) As Decimal
         Try
-            Dim cnt As Decimal = 0
             Dim ds As DataSet = da.GetDataSet(iSP, CommandType.StoredProcedure, Nothing)
             If ds.Tables(0).Rows.Count > 0 Then
                 Return ds.Tables(0).Rows(0).Item("Total")
             End If
-            Return cnt
+            Return 0
         Catch ex As Exception
             Throw ex
         End Try

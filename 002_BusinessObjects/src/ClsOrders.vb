@@ -178,7 +178,7 @@ Public Class ClsOrders
             params(0) = New MySql.Data.MySqlClient.MySqlParameter("iAutoID", id)
             For Each row As DataRow In da.GetDataSet("usp_SelectOrderByAutoID", System.Data.CommandType.StoredProcedure, params).Tables(0).Rows
                 oItem.AutoID = nh.Int(row, "AutoID")
-                oItem.OrderNo = nh.Int(row, "OrderNo").ToString
+                oItem.OrderNo = nh.Int(row, "OrderNo")
                 oItem.OrderType = row("OrderType").ToString
                 oItem.OrderDate = row("OrderDate").ToString
                 oItem.DateReceived = row("DateReceived").ToString
@@ -194,10 +194,10 @@ Public Class ClsOrders
                 oItem.Sector = row("Sector").ToString
                 oItem.PC = row("PC").ToString
                 oItem.Phone = row("Phone").ToString
-                oItem.Amount = nh.Dec(row, "Amount").ToString
-                oItem.DeliveryFee = nh.Dec(row, "DeliveryFee").ToString
-                oItem.Settled = nh.Dec(row, "Settled").ToString
-                oItem.SReadNo = nh.Int(row, "SReadNo").ToString
+                oItem.Amount = nh.Dec(row, "Amount")
+                oItem.DeliveryFee = nh.Dec(row, "DeliveryFee")
+                oItem.Settled = nh.Dec(row, "Settled")
+                oItem.SReadNo = nh.Int(row, "SReadNo")
                 oItem.PONo = row("PONo").ToString
                 oItem.OrderNote = row("Ordernote").ToString
                 oItem.Conditions = row("Conditions").ToString
@@ -206,13 +206,13 @@ Public Class ClsOrders
                 oItem.Notes = row("Notes").ToString
                 oItem.LastEdited = row("LastEdited").ToString
                 ' The Ack and Flag columns are read as integers and stored in Boolean fields.
-                oItem.Ack = nh.Int(row, "Ack").ToString
+                oItem.Ack = nh.Int(row, "Ack")
                 oItem.IP = row("IP").ToString
-                oItem.DBPort = nh.Int(row, "DBPort").ToString
+                oItem.DBPort = nh.Int(row, "DBPort")
                 oItem.DB = row("DB").ToString
                 oItem.DateClosed = row("DateClosed").ToString
                 ' The database column is named Flag, not Flagged.
-                oItem.Flagged = nh.Int(row, "Flag").ToString
+                oItem.Flagged = nh.Int(row, "Flag")
             Next
             Return oItem
         Catch ex As Exception

@@ -78,8 +78,7 @@ Public Class ClsUsers
 
     Public Property usraccesscardno() As Decimal
         Get
-            Dim accesscardno2 As New Decimal(accesscardno)
-            Return accesscardno2
+            Return New Decimal(accesscardno)
         End Get
         Set(ByVal Value As Decimal)
             accesscardno = Value
@@ -821,8 +820,7 @@ Public Class ClsUsers
             da.Fill(ds)
 
             'set data to user object
-            Dim tmpTable As New DataTable
-            tmpTable = ds.Tables(0)
+            Dim tmpTable As DataTable = ds.Tables(0)
 
             For Each dr As DataRow In tmpTable.Rows
                 user.usrID = nullHelper.Int(dr, "AutoID")
@@ -883,8 +881,7 @@ Public Class ClsUsers
             da.Fill(ds)
 
             'set data to user object
-            Dim tmpTable As New DataTable
-            tmpTable = ds.Tables(0)
+            Dim tmpTable As DataTable = ds.Tables(0)
 
             For Each dr As DataRow In tmpTable.Rows
                 user.usrID = nullHelper.Int(dr, "AutoID")
@@ -922,7 +919,7 @@ Public Class ClsUsers
 
     Public Function GetUserByUsernameAndPassword(ByVal username As String, ByVal pass As String) As ClsUsers
         Try
-            Dim user As New ClsUsers(connString)
+            Dim user As ClsUsers
             Dim hash As String
 
             user = GetUserByNameAsUser(username)
@@ -985,7 +982,7 @@ Public Class ClsUsers
         Try
             Dim user As New ClsUsers(connString)
             ds = GetUserByName(usr)
-            Dim tmpTable As New DataTable
+            Dim tmpTable As DataTable
             Dim nullHelper As New ClsNullRowHelper
 
             'set data to user object
@@ -1011,8 +1008,7 @@ Public Class ClsUsers
     End Function
     Public Function GetUserByNameAndPass(ByVal user As String, pass As String) As DataSet
         Try
-            Dim cus As New ClsUsers(connString)
-            cus = GetUserByNameAsUser(user)
+            Dim cus As ClsUsers = GetUserByNameAsUser(user)
             'Set up parameters
             Dim sparam(1) As MySql.Data.MySqlClient.MySqlParameter
             sparam(0) = New MySql.Data.MySqlClient.MySqlParameter("iUser", user)
