@@ -59,7 +59,7 @@ load_schema() {
   local sql=(mariadb --protocol=tcp -h127.0.0.1 -P"$port" -uroot -p"$pass")
   [ "$4" = fresh ] && "${sql[@]}" -e "DROP DATABASE IF EXISTS \`$db\`"
   if ! "${sql[@]}" -e "USE \`$db\`" 2>/dev/null; then
-    sed -E "s/^(CREATE DATABASE IF NOT EXISTS|USE) gartavan;/\1 $db;/" "$ROOT/003_DataLayer/sql/schema.sql" | "${sql[@]}"
+    sed -E "s/^(CREATE DATABASE IF NOT EXISTS|USE) gartavan;/\1 $db;/" "$ROOT/DataLayer/sql/schema.sql" | "${sql[@]}"
   fi
 }
 

@@ -3,12 +3,12 @@
 # when new), the stand-ins, and Xvfb when no DISPLAY is set.
 source "$(dirname "$0")/env.sh"
 install_missing
-build 001_GartaVan/src/GartaVan.vbproj
+build GartaVan/src/GartaVan.vbproj
 start_db 3306 'YOUR_DB_PASSWORD'
 load_schema 3306 'YOUR_DB_PASSWORD' gartavan
 source "$ROOT/stubs/storedb.sh"
 load_schema 3307 '<password>' gartavan
 start_smtp
 start_display
-cd "$ROOT/001_GartaVan/src/bin/Debug/net48"
+cd "$ROOT/GartaVan/src/bin/Debug/net48"
 exec mono GartaVan.exe
